@@ -1,0 +1,6 @@
+Partial Class DataSetWork
+
+    Partial Class DataTableRenameDataTable
+
+    End Class
+End Class
