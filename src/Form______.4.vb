@@ -211,6 +211,68 @@ Public Class Form画像回転切取
         情報表示()
     End Sub
 
+    ''' <summary>
+    ''' 傾き調整: 基準点(角0)を軸に、角1がカーソルを向くまで枠を回す。枠の大きさは変えない。
+    ''' </summary>
+    Private Sub MouseMove方式2()
+        傾width = 選択枠サイズ.Width
+        傾height = 選択枠サイズ.Height
+        基準傾斜角 = Math.Atan2(今回位置.Y - 基準点.Y, 今回位置.X - 基準点.X)
+        傾斜枠設定()
+        情報表示()
+    End Sub
+
+    ''' <summary>
+    ''' 枠幅調整: カーソルを角2とし、基準点から基準傾斜角の向きの枠の幅と高さを決める。
+    ''' </summary>
+    Private Sub MouseMove方式3()
+        Dim dx As Double = 今回位置.X - 基準点.X
+        Dim dy As Double = 今回位置.Y - 基準点.Y
+        Dim cos As Double = Math.Cos(基準傾斜角)
+        Dim sin As Double = Math.Sin(基準傾斜角)
+        傾width = Math.Max(1, CInt(dx * cos + dy * sin))
+        傾height = Math.Max(1, CInt(-dx * sin + dy * cos))
+        傾斜枠設定()
+        縦率 = 傾height / 傾width
+        情報表示()
+    End Sub
+
+    ''' <summary>
+    ''' 基準点・基準傾斜角・傾width・傾heightから四隅と選択枠サイズを決める。
+    ''' </summary>
+    Private Sub 傾斜枠設定()
+        Dim cos As Double = Math.Cos(基準傾斜角)
+        Dim sin As Double = Math.Sin(基準傾斜角)
+        Dim 幅方向 As New Point(CInt(傾width * cos), CInt(傾width * sin))
+        Dim 高さ方向 As New Point(CInt(-傾height * sin), CInt(傾height * cos))
+        四角位置(0) = 基準点
+        四角位置(1) = 基準点 + 幅方向
+        四角位置(2) = 基準点 + 幅方向 + 高さ方向
+        四角位置(3) = 基準点 + 高さ方向
+        選択枠サイズ = New Size(傾width, 傾height)
+    End Sub
+
+    ''' <summary>
+    ''' PictureBox0 (Zoom) の大きさと画像から、表示倍率と画像が表示される枠を求める。
+    ''' </summary>
+    Private Sub 変数設定()
+        box幅 = PictureBox0.ClientSize
+        img幅 = PictureBox0.Image.Size
+        imgTAN = img幅.Height / img幅.Width
+        boxTAN = box幅.Height / box幅.Width
+        If imgTAN > boxTAN Then
+            接触辺 = 縦に接触
+            img表示率 = box幅.Height / img幅.Height
+        Else
+            接触辺 = 横に接触
+            img表示率 = box幅.Width / img幅.Width
+        End If
+        img実体率 = 1.0 / img表示率
+        表現枠.Size = New Size(CInt(img幅.Width * img表示率), CInt(img幅.Height * img表示率))
+        表現枠.Location = New Point((box幅.Width - 表現枠.Width) \ 2, (box幅.Height - 表現枠.Height) \ 2)
+        img位置 = 表現枠.Location
+    End Sub
+
     Private Sub 情報表示()
         ' Figures are multiplied by img実体率 to read in image pixels. A zero-width or zero-height
         ' frame shows Infinity or NaN rather than failing.

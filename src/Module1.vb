@@ -218,6 +218,16 @@ Module Module1
             readSize(filePath)
             Return sizeSave.Height
         End Function
+        ' 同じパスなら前回読んだサイズを使う
+        Private Sub readSize(ByVal filePath As String)
+            If filePath = pathSave Then Exit Sub
+            Using fs As New System.IO.FileStream(filePath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                Using img As Image = Image.FromStream(fs, False, False)
+                    sizeSave = img.Size
+                End Using
+            End Using
+            pathSave = filePath
+        End Sub
     End Class
 
     Public Sub SetFileクリップ(ByVal 趣旨 As String, ByVal filePath As String)
@@ -340,16 +350,16 @@ Module Module1
                 "<指定日:yy_MM_dd>", _
                 "<指定日:yyyy年MM月dd日>", _
                 "<指定日:ggy年M月d日>"}
-            Format文字列初期登録sub("", strList)
-            Format文字列初期登録sub("", strList)
-            Format文字列初期登録sub("", strList)
+            Format文字列初期登録sub("Format文字列", strList)
+            Format文字列初期登録sub("新規作成定義", strList)
+            Format文字列初期登録sub("期間指定一括作成定義", strList)
             strList = New String() { _
                 "", _
                 "<連番:000>", _
                 "<連番:000><名前>", _
                 "<更新日:yyyy_MM_dd>_<名前>", _
                 "<更新日:yyyy_MM_dd>_<連番:000>"}
-            Format文字列初期登録sub("", strList)
+            Format文字列初期登録sub("一括変更定義", strList)
 
         End Sub
 
