@@ -124,6 +124,11 @@ Partial Public Class Form1
                 End If
         End Select
     End Sub
+    ' ピクチャーボックスにフォーカスがある時は X・V・C をボタンのニーモニックに取られず Form1_KeyPress へ回す
+    Protected Overrides Function ProcessMnemonic(ByVal charCode As Char) As Boolean
+        If PictureBox1.Focused Then Return False
+        Return MyBase.ProcessMnemonic(charCode)
+    End Function
 #Region "設定"
     Private Sub 設定読込()
         With My.Settings

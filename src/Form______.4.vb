@@ -70,6 +70,11 @@ Public Class Form画像回転切取
         変数設定()
     End Sub
 
+    ' Mono maximizes the window only after Load, so the box's new size is read here too.
+    Private Sub PictureBox0_SizeChanged(sender As Object, e As EventArgs) Handles PictureBox0.SizeChanged
+        If PictureBox0.Image IsNot Nothing Then 変数設定()
+    End Sub
+
     Private Sub Form画像回転切取_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
 
     End Sub

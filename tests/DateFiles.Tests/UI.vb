@@ -1,0 +1,127 @@
+Imports System.Reflection
+Imports System.Threading
+
+' Runs the program's forms on one thread with a message loop, as the program itself does, and
+' reaches the private members that the forms' handlers use.
+Public Module UI
+    Private marshal As Control
+    Private ReadOnly ready As New ManualResetEvent(False)
+
+    Private Sub Start()
+        If marshal IsNot Nothing Then Exit Sub
+        Dim t As New Thread(Sub()
+                                marshal = New Control()
+                                marshal.CreateControl()
+                                Dim h = marshal.Handle
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    ' Runs the action on the UI thread and hands back what it threw.
+    Public Sub Run(ByVal action As Action)
+        If marshal IsNot Nothing AndAlso Not marshal.InvokeRequired Then
+            action()
+            Exit Sub
+        End If
+        SyncLock ready
+            Start()
+            Dim err As Exception = Nothing
+            marshal.Invoke(CType(Sub()
+                                     Try
+                                         action()
+                                     Catch ex As Exception
+                                         err = ex
+                                     End Try
+                                 End Sub, MethodInvoker))
+            If err IsNot Nothing Then Throw New Exception(err.Message, err)
+        End SyncLock
+    End Sub
+
+    Public Function Run(Of T)(ByVal f As Func(Of T)) As T
+        Dim r As T
+        Run(Sub() r = f())
+        Return r
+    End Function
+
+    ' The program's main window, made the way My.Application makes it.
+    Public ReadOnly Property Main As Form1
+        Get
+            Return Run(Function()
+                           Dim f = DateFiles.My.MyProject.Forms.Form1
+                           If Not f.Visible Then f.Show()
+                           Return f
+                       End Function)
+        End Get
+    End Property
+
+    ' While the next modal dialog of type T is open, does what the user would do in it.
+    Public Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If TypeOf f Is T AndAlso f.Visible Then
+                                           timer.Stop()
+                                           timer.Dispose()
+                                           act(DirectCast(f, T))
+                                           Exit Sub
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ' Answers the next message box by clicking the button whose text starts with answer.
+    Public Sub Answer(ByVal answer As String)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.GetType().Name = "MessageBoxForm" Then
+                                           For Each c As Control In f.Controls
+                                               If TypeOf c Is Button AndAlso c.Text.Replace("&", "").StartsWith(answer) Then
+                                                   timer.Stop()
+                                                   timer.Dispose()
+                                                   DirectCast(c, Button).PerformClick()
+                                                   Exit Sub
+                                               End If
+                                           Next
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Private Const Any As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    Public Function CallPrivate(ByVal target As Object, ByVal name As String, ParamArray args() As Object) As Object
+        Dim t As Type = If(TypeOf target Is Type, DirectCast(target, Type), target.GetType())
+        Dim o As Object = If(TypeOf target Is Type, Nothing, target)
+        Dim m = t.GetMethods(Any).First(Function(x) x.Name = name AndAlso x.GetParameters().Length = args.Length)
+        Try
+            Return m.Invoke(o, args)
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+
+    Public Function Field(ByVal target As Object, ByVal name As String) As Object
+        Dim t As Type = If(TypeOf target Is Type, DirectCast(target, Type), target.GetType())
+        Return t.GetField(name, Any).GetValue(If(TypeOf target Is Type, Nothing, target))
+    End Function
+
+    ' Raises a control's own event (OnMouseClick, OnMouseMove...) so the form's handler runs.
+    Public Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        CallPrivate(c, onEvent, e)
+    End Sub
+
+    ' A new empty folder for one test.
+    Public Function NewFolder() As String
+        Dim p = Path.Combine(Path.GetTempPath(), "DateFilesTest", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(p)
+        Return p
+    End Function
+End Module
