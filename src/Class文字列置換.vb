@@ -41,11 +41,13 @@ Public Class Class文字列置換
             名 = タグ.Substring(0, 区切)
             引数 = タグ.Substring(区切 + 1)
         End If
+        ' 年号(g)を含む日付書式は和暦で(Module1.日付toString の「和暦」指定と同じ)
+        Dim 日付書式 As String = If(引数.Contains("g") AndAlso Not 引数.Contains("和暦"), "和暦" & 引数, 引数)
         Select Case 名
             Case "指定日"
-                Return 日付toString(指定日付, 引数)
+                Return 日付toString(指定日付, 日付書式)
             Case "更新日"
-                Return 日付toString(IO.File.GetLastWriteTime(IO.Path.Combine(対象フォルダ, 選択ファイル名)), 引数)
+                Return 日付toString(IO.File.GetLastWriteTime(IO.Path.Combine(対象フォルダ, 選択ファイル名)), 日付書式)
             Case "連番"
                 Return 連番.ToString(引数)
             Case "名前"

@@ -293,6 +293,8 @@ Partial Public Class Form1
         Select Case e.ChangeType
             Case WatcherChangeTypes.Created
                 '変更の種類はファイルが作成された
+                ' Mono reports a rename as Deleted and Created; a name this program already put in the list stays once.
+                If ListBoxFiles.Items.Contains(fileName) OrElse ListBoxFiles.Items.Contains(" " & fileName) Then Exit Sub
                 Dim atr As IO.FileAttributes
                 atr = IO.File.GetAttributes(e.FullPath)
                 If (atr And IO.FileAttributes.Directory) = IO.FileAttributes.Directory Then
@@ -309,6 +311,8 @@ Partial Public Class Form1
                 End If
             Case WatcherChangeTypes.Deleted
                 '変更の種類はフォルダが削除された
+                ' The old name of a rename (Mono) is no longer listed, and the selection stays.
+                If Not ListBoxFiles.Items.Contains(fileName) AndAlso Not ListBoxFiles.Items.Contains(" " & fileName) Then Exit Sub
                 ix = ListBoxFiles.SelectedIndex
                 ' A deleted item can no longer be checked for being a folder, so both the plain
                 ' and the space-prefixed names are removed. Removing a name that is not listed

@@ -126,7 +126,7 @@ Partial Class Form新規作成
         'ComboBox_Format
         '
         Me.ComboBox_Format.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.ComboBox_Format.DisplayMember = "新規作成定義.str"
+        Me.ComboBox_Format.DisplayMember = "str"
         Me.ComboBox_Format.Font = New System.Drawing.Font("メイリオ", 9.0!)
         Me.ComboBox_Format.FormattingEnabled = True
         Me.ComboBox_Format.Location = New System.Drawing.Point(344, 52)
@@ -136,7 +136,7 @@ Partial Class Form新規作成
         Me.ComboBox_Format.Size = New System.Drawing.Size(248, 26)
         Me.ComboBox_Format.TabIndex = 10
         Me.ComboBox_Format.Text = "<指定日:yyyy_MM_dd>"
-        Me.ComboBox_Format.ValueMember = "新規作成定義.str"
+        Me.ComboBox_Format.ValueMember = "str"
         '
         'ProgressBar1
         '

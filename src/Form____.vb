@@ -8,7 +8,11 @@ Public Class Form新規作成
     Private 拡張子 As String
 
     Private Sub Form新規作成_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ComboBox_Format.DataSource = Form1.DataSet設定
+        ComboBox_Format.DataSource = Form1.DataSet設定.Tables("新規作成定義")
+        ' 別フォルダ保存の候補は登録済フォルダ。表示中のフォルダはそのまま残す
+        Dim 保存先 As String = ComboBoxフォルダ.Text
+        ComboBoxフォルダ.DataSource = C設定.DS.Tables("Folders")
+        ComboBoxフォルダ.Text = 保存先
         Me.原型ファイルリスト作成()
         ComboBox原型ファイル.SelectedItem = My.Settings.fm原型ファイル
         ComboBox_Format.Text = My.Settings.fmFormat

@@ -174,7 +174,7 @@ Partial Class Form期間一括作成
         'ComboBox_Format
         '
         Me.ComboBox_Format.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.ComboBox_Format.DisplayMember = "期間指定一括作成定義.str"
+        Me.ComboBox_Format.DisplayMember = "str"
         Me.ComboBox_Format.Font = New System.Drawing.Font("メイリオ", 9.0!)
         Me.ComboBox_Format.FormattingEnabled = True
         Me.ComboBox_Format.Location = New System.Drawing.Point(128, 56)
@@ -184,7 +184,7 @@ Partial Class Form期間一括作成
         Me.ComboBox_Format.Size = New System.Drawing.Size(232, 26)
         Me.ComboBox_Format.TabIndex = 42
         Me.ComboBox_Format.Text = "<指定日:yyyy_MM_dd>"
-        Me.ComboBox_Format.ValueMember = "期間指定一括作成定義.str"
+        Me.ComboBox_Format.ValueMember = "str"
         '
         'Button書式定義
         '

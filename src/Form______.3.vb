@@ -9,7 +9,7 @@ Public Class Form期間一括作成
     Public CM置換 As Class文字列置換
 
     Private Sub Form期間一括作成_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ComboBox_Format.DataSource = Form1.DataSet設定
+        ComboBox_Format.DataSource = Form1.DataSet設定.Tables("期間指定一括作成定義")
 
         Button中止.Select()
         ' Default range is one month less a day, e.g. 15 Mar to 14 Apr.

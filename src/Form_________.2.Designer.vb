@@ -138,7 +138,7 @@ Partial Class Form日付ファイル名変更
         'ComboBox_Format
         '
         Me.ComboBox_Format.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.ComboBox_Format.DisplayMember = "Format文字列.str"
+        Me.ComboBox_Format.DisplayMember = "str"
         Me.ComboBox_Format.Font = New System.Drawing.Font("メイリオ", 9.0!)
         Me.ComboBox_Format.FormattingEnabled = True
         Me.ComboBox_Format.Location = New System.Drawing.Point(256, 8)
@@ -148,7 +148,7 @@ Partial Class Form日付ファイル名変更
         Me.ComboBox_Format.Size = New System.Drawing.Size(304, 26)
         Me.ComboBox_Format.TabIndex = 21
         Me.ComboBox_Format.Text = "<指定日:yyyy_MM_dd>"
-        Me.ComboBox_Format.ValueMember = "Format文字列.str"
+        Me.ComboBox_Format.ValueMember = "str"
         '
         'CheckBox作成日時
         '

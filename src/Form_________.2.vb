@@ -17,7 +17,7 @@ Public Class Form日付ファイル名変更
         ' treated as a cancel; only Buttonファイル名変更 clears it.
         Me.中止フラグ = True
         'DataSource
-        Me.ComboBox_Format.DataSource = Form1.DataSet設定
+        Me.ComboBox_Format.DataSource = Form1.DataSet設定.Tables("Format文字列")
         'テキスト
         Me.ComboBox_Format.Text = My.Settings.fnFormat
         Me.TextBoxファイル.Text = CM置換.選択ファイル名

@@ -66,7 +66,7 @@ Partial Class Formファイル名一括変更
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ComboBox_Format.BackColor = System.Drawing.Color.White
         Me.ComboBox_Format.DataSource = Me.DataSet1BindingSource
-        Me.ComboBox_Format.DisplayMember = "一括変更定義.str"
+        Me.ComboBox_Format.DisplayMember = "str"
         Me.ComboBox_Format.Font = My.MySettings.Default.Font9
         Me.ComboBox_Format.ForeColor = System.Drawing.Color.Black
         Me.ComboBox_Format.FormattingEnabled = True
@@ -76,7 +76,7 @@ Partial Class Formファイル名一括変更
         Me.ComboBox_Format.Name = "ComboBox_Format"
         Me.ComboBox_Format.Size = New System.Drawing.Size(320, 26)
         Me.ComboBox_Format.TabIndex = 2
-        Me.ComboBox_Format.ValueMember = "一括変更定義.str"
+        Me.ComboBox_Format.ValueMember = "str"
         '
         'DataGridView1
         '

@@ -5,7 +5,7 @@ Public Class Formファイル名一括変更
     Private Sub Formファイル名一括変更_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label処理対象フォルダ.Text = フォルダ
 
-        ComboBox_Format.DataSource = Form1.DataSet設定
+        ComboBox_Format.DataSource = Form1.DataSet設定.Tables("一括変更定義")
         ComboBox_Format.Text = My.Settings.rnFormat
 
         ReadFolder()
