@@ -24,6 +24,7 @@ Public Class BrowseTests
                    Assert.Equal(d, DateFiles.My.Settings.対象フォルダ)
                    Assert.Equal("a.txt", DateFiles.My.Settings.選択ファイル名)
                    f = UI.Main
+                   Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
                    UI.CallPrivate(f, "setFolderFile", Path.Combine(d, "missing"), "")
                    Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory), UI.Field(f, "対象フォルダ"))
                End Sub)

@@ -31,13 +31,15 @@ Public Module UI
         SyncLock ready
             Start()
             Dim err As Exception = Nothing
-            marshal.Invoke(CType(Sub()
-                                     Try
-                                         action()
-                                     Catch ex As Exception
-                                         err = ex
-                                     End Try
-                                 End Sub, MethodInvoker))
+            Dim done = marshal.BeginInvoke(CType(Sub()
+                                                     Try
+                                                         action()
+                                                     Catch ex As Exception
+                                                         err = ex
+                                                     End Try
+                                                 End Sub, MethodInvoker))
+            ' A dialog left open would block the UI thread: fail instead of hanging.
+            If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("the UI thread is still busy")
             If err IsNot Nothing Then Throw New Exception(err.Message, err)
         End SyncLock
     End Sub
