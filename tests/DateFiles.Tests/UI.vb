@@ -120,6 +120,30 @@ Public Module UI
         CallPrivate(c, onEvent, e)
     End Sub
 
+    ' Pumps the UI thread's messages for a while (file watcher events, timers).
+    Public Sub Pump(ByVal ms As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        Do While DateTime.Now < until
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ' Opens folder in the main window and selects item, as the start does with a path argument.
+    Public Function Open(ByVal folder As String, Optional ByVal item As String = "") As Form1
+        Dim f = Main
+        CallPrivate(f, "setFolderFile", folder, item)
+        Return f
+    End Function
+
+    ' The date list's click on day d of year y, month m.
+    Public Sub ClickDay(ByVal f As Form1, ByVal y As Integer, ByVal m As Integer, ByVal d As Integer)
+        f.NumericUpDown年.Value = y
+        f.ComboBox月.Text = m & "月"
+        f.ListBox日付.SelectedIndex = d - 1
+        Raise(f.ListBox日付, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+    End Sub
+
     ' A new empty folder for one test.
     Public Function NewFolder() As String
         Dim p = Path.Combine(Path.GetTempPath(), "DateFilesTest", Guid.NewGuid().ToString("N"))
