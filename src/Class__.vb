@@ -39,6 +39,8 @@ Public Class Class祝日
                 Ds.WriteXml(writer)
                 writer.Close()
             End Using
+            ' 編集した定義で次の参照時に年間の祝日を作り直す
+            設定年 = 0
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

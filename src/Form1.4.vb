@@ -80,7 +80,8 @@ Partial Public Class Form1
 		ListBox日付.Refresh()
 	End Sub
 
-	Private Sub ComboBox月_TextChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox月.TextChanged
+	' Mono raises no TextChanged when an item of this drop-down list is picked, so a pick rebuilds the list too.
+	Private Sub ComboBox月_TextChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox月.TextChanged, ComboBox月.SelectedIndexChanged
 		set日付ListBox()
 	End Sub
 
@@ -311,6 +312,7 @@ Partial Public Class Form1
 		f.ShowDialog()
 		If MessageBox.Show("祝日定義を保存しますか？", "実行確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
 			祝日.write()
+			set日付ListBox()
 		End If
 	End Sub
 

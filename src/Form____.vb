@@ -286,6 +286,8 @@ Public Class Form新規作成
         Me.Close()
     End Sub
     Private Sub ComboBox原型ファイル_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox原型ファイル.SelectedIndexChanged
+        ' 原型の拡張子を新ファイル名に反映する
+        disp新ファイル名()
         setFocus()
     End Sub
 

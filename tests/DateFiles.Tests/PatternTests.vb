@@ -39,4 +39,122 @@ Public Class PatternTests
         Assert.Equal("2024／02／03_012", r.ファイル名置換("<指定日:yyyy/MM/dd>_<連番:000>", #2/3/2024#, 12))
         Assert.Equal(#2/3/2024#, r.指定日付)
     End Sub
+
+    Private Shared Function Items(ByVal f As Form1) As String()
+        Return f.ListBoxFiles.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
+    End Function
+
+    Private Shared Function Twofiles() As String
+        Dim d = NewFolder()
+        File.WriteAllText(Path.Combine(d, "a.txt"), "x")
+        File.WriteAllText(Path.Combine(d, "b.txt"), "x")
+        Return d
+    End Function
+
+    <Fact>
+    Public Sub DateRenameRenamesTheFileAfterTheClickedDay()
+        Dim d = Twofiles()
+        UI.Run(Sub()
+                   Dim f = UI.Open(d, "a.txt")
+                   f.ComboBox日付実行モード.Text = "ファイル名変更"
+                   Dim shown As String = Nothing
+                   UI.OnDialog(Of Form日付ファイル名変更)(Sub(dlg)
+                                                      dlg.TextBox前付加.Text = "p_"
+                                                      CType(UI.Field(dlg, "ComboBox_Format"), ComboBox).Text = "<指定日:yyyy_MM_dd>"
+                                                      dlg.TextBox後付加.Text = "_<右:<名前>:1>"
+                                                      shown = dlg.TextBox新ファイル名.Text
+                                                      dlg.Buttonファイル名変更.PerformClick()
+                                                  End Sub)
+                   UI.ClickDay(f, 2024, 1, 8)
+                   Assert.Equal("p_2024_01_08_a.txt", shown)
+                   Assert.True(File.Exists(Path.Combine(d, "p_2024_01_08_a.txt")))
+                   Assert.Equal({".   2 file", "p_2024_01_08_a.txt", "b.txt"}, Items(f))
+                   Assert.Equal("b.txt", f.ListBoxFiles.Text)
+                   Assert.Equal({Path.Combine(d, "p_2024_01_08_a.txt")}, CType(Clipboard.GetData(DataFormats.FileDrop), String()))
+                   ' 中止 changes nothing
+                   UI.OnDialog(Of Form日付ファイル名変更)(Sub(dlg) dlg.Button中止.PerformClick())
+                   UI.ClickDay(f, 2024, 1, 9)
+                   Assert.True(File.Exists(Path.Combine(d, "b.txt")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BulkRenameNumbersTheFilesAndPutsThemBackWhenOneFails()
+        Dim d = Twofiles()
+        File.WriteAllText(Path.Combine(d, "c.jpg"), "x")
+        UI.Run(Sub()
+                   Dim f = UI.Open(d)
+                   UI.OnDialog(Of Formファイル名一括変更)(Sub(dlg)
+                                                      dlg.ComboBox_Format.Text = "x<連番:00>"
+                                                      dlg.NumericUpDown連番初期値.Value = 5
+                                                      UI.CallPrivate(dlg, "ReadFolder")
+                                                      Assert.True(dlg.NumericUpDown連番初期値.Visible)
+                                                      dlg.Button一括ファイル名変更.PerformClick()
+                                                  End Sub)
+                   f.一括名前変更ToolStripMenuItem.PerformClick()
+                   Assert.Equal({"x05", "x06", "x07"}, Directory.GetFiles(d).Select(Function(p) Path.GetFileNameWithoutExtension(p)).OrderBy(Function(n) n).ToArray())
+                   Assert.Equal(2, Directory.GetFiles(d, "*.txt").Length)
+                   ' two names the same: the second fails, and all are put back
+                   Dim before = Directory.GetFiles(d).OrderBy(Function(n) n).ToArray()
+                   UI.OnDialog(Of Formファイル名一括変更)(Sub(dlg)
+                                                      dlg.ComboBox_Format.Text = "same"
+                                                      UI.CallPrivate(dlg, "ReadFolder")
+                                                      Assert.False(dlg.NumericUpDown連番初期値.Visible)
+                                                      UI.Answer("Yes")
+                                                      dlg.Button一括ファイル名変更.PerformClick()
+                                                      dlg.Close()
+                                                  End Sub)
+                   f.一括名前変更ToolStripMenuItem.PerformClick()
+                   Assert.Equal(before, Directory.GetFiles(d).OrderBy(Function(n) n).ToArray())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PatternListsAreEditedAndKeptAcrossStarts()
+        Dim d = Twofiles()
+        Dim settingFile = Path.Combine(DateFiles.My.Application.Info.DirectoryPath, "DateFilesSetting.xml")
+        Try
+            UI.Run(Sub()
+                       Dim f = UI.Open(d, "a.txt")
+                       f.ComboBox日付実行モード.Text = "ファイル名変更"
+                       UI.OnDialog(Of Form日付ファイル名変更)(
+                           Sub(dlg)
+                               UI.OnDialog(Of Form定義文字列編集)(
+                                   Sub(ed)
+                                       Assert.Equal("Format文字列", ed.BindingSource1.DataMember)
+                                       ' a row typed into the grid's last line
+                                       CType(ed.BindingSource1.DataSource, DataSet).Tables(ed.BindingSource1.DataMember).Rows.Add("<名前>_new")
+                                       Dim g = ed.DataGridViewFormat文字列
+                                       Dim k = g.Rows.Count - 2
+                                       g.ClearSelection()
+                                       g.Rows(k).Cells(0).Selected = True
+                                       ed.Button上へ移動.PerformClick()
+                                       Assert.Equal("<名前>_new", g.Rows(k - 1).Cells(0).Value)
+                                       ed.Button下へ移動.PerformClick()
+                                       Assert.Equal("<名前>_new", g.Rows(k).Cells(0).Value)
+                                       ed.Button登録.PerformClick()
+                                   End Sub)
+                               dlg.Button文字列登録.PerformClick()
+                               Assert.Contains("<名前>_new", DateFiles.My.MyProject.Forms.Form1.DataSet設定.Tables("Format文字列").Rows.Cast(Of DataRow).Select(Function(r) r("str").ToString()))
+                               Assert.Contains("<名前>_new", CType(UI.Field(dlg, "ComboBox_Format"), ComboBox).Items.Cast(Of DataRowView).Select(Function(r) CStr(r("str"))))
+                               dlg.Button中止.PerformClick()
+                           End Sub)
+                       UI.ClickDay(f, 2024, 1, 8)
+                       f.Close()
+                       Assert.Contains("&lt;名前&gt;_new", File.ReadAllText(settingFile))
+                       f = UI.Main
+                       Assert.Contains("<名前>_new", f.DataSet設定.Tables("Format文字列").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("str"))))
+                   End Sub)
+        Finally
+            File.Delete(settingFile)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ThePatternHelpShipsBesideTheProgram()
+        Dim help = File.ReadAllText(Path.Combine(Application.StartupPath, "info_replace.html"))
+        For Each tag In {"&lt;指定日:", "&lt;更新日:", "&lt;連番:", "&lt;名前&gt;", "&lt;右:"}
+            Assert.Contains(tag, help)
+        Next
+    End Sub
 End Class

@@ -106,13 +106,17 @@ Public Module UI
         Try
             Return m.Invoke(o, args)
         Catch ex As TargetInvocationException
-            Throw ex.InnerException
+            System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+            Return Nothing
         End Try
     End Function
 
     Public Function Field(ByVal target As Object, ByVal name As String) As Object
         Dim t As Type = If(TypeOf target Is Type, DirectCast(target, Type), target.GetType())
-        Return t.GetField(name, Any).GetValue(If(TypeOf target Is Type, Nothing, target))
+        Dim o = If(TypeOf target Is Type, Nothing, target)
+        ' a WithEvents control is a property over a field named _name
+        Dim fi = If(t.GetField(name, Any), t.GetField("_" & name, Any))
+        Return fi.GetValue(o)
     End Function
 
     ' Raises a control's own event (OnMouseClick, OnMouseMove...) so the form's handler runs.
