@@ -755,6 +755,8 @@ Partial Public Class Form1
     Private Sub 画像回転(回転方式 As Drawing.RotateFlipType)
 
         With PictureBox1
+            ' libgdiplus leaves a bitmap that was drawn on unflipped; a clone of it flips.
+            .Image = CType(.Image.Clone(), Image)
             ' RotateFlip changes the Image object in place, so the saving and cropping forms that
             ' receive this object get the rotated pixels.
             .Image.RotateFlip(回転方式)

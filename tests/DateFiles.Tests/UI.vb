@@ -23,6 +23,10 @@ Public Module UI
     End Sub
 
     ' Runs the action on the UI thread and hands back what it threw.
+    ' What a dialog's handler threw; the dialog is closed so the test can end.
+    Private dialogError As Exception
+    Private ReadOnly timers As New List(Of System.Windows.Forms.Timer)
+
     Public Sub Run(ByVal action As Action)
         If marshal IsNot Nothing AndAlso Not marshal.InvokeRequired Then
             action()
@@ -36,6 +40,13 @@ Public Module UI
                                                          action()
                                                      Catch ex As Exception
                                                          err = ex
+                                                     Finally
+                                                         For Each t In timers
+                                                             t.Dispose()
+                                                         Next
+                                                         timers.Clear()
+                                                         If dialogError IsNot Nothing Then err = dialogError
+                                                         dialogError = Nothing
                                                      End Try
                                                  End Sub, MethodInvoker))
             ' A dialog left open would block the UI thread: fail instead of hanging.
@@ -64,12 +75,17 @@ Public Module UI
     ' While the next modal dialog of type T is open, does what the user would do in it.
     Public Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        timers.Add(timer)
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
                                        If TypeOf f Is T AndAlso f.Visible Then
                                            timer.Stop()
-                                           timer.Dispose()
-                                           act(DirectCast(f, T))
+                                           Try
+                                               act(DirectCast(f, T))
+                                           Catch ex As Exception
+                                               If dialogError Is Nothing Then dialogError = ex
+                                               f.Close()
+                                           End Try
                                            Exit Sub
                                        End If
                                    Next
@@ -80,13 +96,13 @@ Public Module UI
     ' Answers the next message box by clicking the button whose text starts with answer.
     Public Sub Answer(ByVal answer As String)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        timers.Add(timer)
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
                                        If f.GetType().Name = "MessageBoxForm" Then
                                            For Each c As Control In f.Controls
                                                If TypeOf c Is Button AndAlso c.Text.Replace("&", "").StartsWith(answer) Then
                                                    timer.Stop()
-                                                   timer.Dispose()
                                                    DirectCast(c, Button).PerformClick()
                                                    Exit Sub
                                                End If
@@ -118,6 +134,10 @@ Public Module UI
         Dim fi = If(t.GetField(name, Any), t.GetField("_" & name, Any))
         Return fi.GetValue(o)
     End Function
+
+    Public Sub SetField(ByVal target As Object, ByVal name As String, ByVal value As Object)
+        target.GetType().GetField(name, Any).SetValue(target, value)
+    End Sub
 
     ' Raises a control's own event (OnMouseClick, OnMouseMove...) so the form's handler runs.
     Public Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
