@@ -541,7 +541,8 @@ Partial Public Class Form1
 
         Dim カットコピー As String = クリップタイプ()
 
-        Dim myCollection As System.Collections.Specialized.StringCollection = Clipboard.GetFileDropList()
+        ' Mono's GetFileDropList casts the dropped names to a StringCollection and fails; they are a String array.
+        Dim myCollection As String() = CType(Clipboard.GetData(DataFormats.FileDrop), String())
 
         For i As Integer = 0 To myCollection.Count - 1
 

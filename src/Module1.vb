@@ -255,6 +255,8 @@ Module Module1
         dropEffect(3) = CType(0, Byte)
         Dim dropStream As System.IO.Stream = New System.IO.MemoryStream(4)
         dropStream.Write(dropEffect, 0, dropEffect.Length)
+        ' Mono's clipboard hands this same stream to the paste, which reads it from here
+        dropStream.Position = 0
 
         Dim data As New DataObject
         'ファイルドロップ(ファイルパス,モード)

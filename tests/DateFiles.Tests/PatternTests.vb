@@ -71,6 +71,11 @@ Public Class PatternTests
                    Assert.Equal({".   2 file", "p_2024_01_08_a.txt", "b.txt"}, Items(f))
                    Assert.Equal("b.txt", f.ListBoxFiles.Text)
                    Assert.Equal({Path.Combine(d, "p_2024_01_08_a.txt")}, CType(Clipboard.GetData(DataFormats.FileDrop), String()))
+                   ' the cut is pasted into another folder
+                   Dim other = NewFolder()
+                   UI.Open(other).ファイル貼り付けVToolStripMenuItem.PerformClick()
+                   Assert.True(File.Exists(Path.Combine(other, "p_2024_01_08_a.txt")))
+                   UI.Open(d, "b.txt")
                    ' 中止 changes nothing
                    UI.OnDialog(Of Form日付ファイル名変更)(Sub(dlg) dlg.Button中止.PerformClick())
                    UI.ClickDay(f, 2024, 1, 9)
