@@ -457,8 +457,11 @@ Partial Public Class Form1
 				.連番 = 連番
 			End With
 			.ShowDialog()
+			' The watcher may report a new file in this folder only after the dialog has closed.
+			Dim 新ファイル名 As String = .TextBox新ファイル名.Text
+			If File.Exists(Path.Combine(対象フォルダ, 新ファイル名)) AndAlso Not ListBoxFiles.Items.Contains(新ファイル名) Then ListBoxFiles.Items.Add(新ファイル名)
 			' Selects the new file only if the list already holds an item with exactly that text.
-			ListBoxFiles.SelectedItem = .TextBox新ファイル名.Text
+			ListBoxFiles.SelectedItem = 新ファイル名
 		End With
 		ListBox日付マウス位置設定()
 	End Sub
