@@ -22,7 +22,6 @@ Public Class BrowseTests
                    f.Close()
                    Assert.Equal(d, DateFiles.My.Settings.対象フォルダ)
                    Assert.Equal("a.txt", DateFiles.My.Settings.選択ファイル名)
-                   Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
                    f = UI.Open(Path.Combine(d, "missing"))
                    Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory), UI.Field(f, "対象フォルダ"))
                End Sub)

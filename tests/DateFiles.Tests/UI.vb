@@ -65,6 +65,8 @@ Public Module UI
     Public ReadOnly Property Main As Form1
         Get
             Return Run(Function()
+                           ' The test host's arguments name no folder, so Load opens the desktop.
+                           Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
                            Dim f = DateFiles.My.MyProject.Forms.Form1
                            If Not f.Visible Then f.Show()
                            Return f
