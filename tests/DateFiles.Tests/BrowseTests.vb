@@ -9,10 +9,6 @@ Public Class BrowseTests
         Return d
     End Function
 
-    Private Shared Function Items(ByVal f As Form1) As String()
-        Return f.ListBoxFiles.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
-    End Function
-
     <Fact>
     Public Sub StartOpensTheFolderWithTheFileSelectedAndSavesThemOnExit()
         Dim d = TryFolder()

@@ -37,13 +37,6 @@ Public Class CalendarTests
         Return f.ListBox日付.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
     End Function
 
-    Private Shared Function Twofiles() As String
-        Dim d = NewFolder()
-        File.WriteAllText(Path.Combine(d, "a.txt"), "x")
-        File.WriteAllText(Path.Combine(d, "b.txt"), "x")
-        Return d
-    End Function
-
     <Fact>
     Public Sub DayListShowsTheMonthWithHolidaysAndColours()
         UI.Run(Sub()
@@ -95,7 +88,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub TimestampSetsTheChosenTimesOnTheClickedDay()
-        Dim d = Twofiles()
+        Dim d = TwoFiles()
         Dim a = Path.Combine(d, "a.txt"), b = Path.Combine(d, "b.txt")
         File.SetLastWriteTime(b, #1/2/2020 8:09:10 AM#)
         UI.Run(Sub()
@@ -122,7 +115,7 @@ Public Class CalendarTests
 
     <Fact>
     Public Sub YearMonthListFollowsItsFormatAndRenamesTheSelection()
-        Dim d = Twofiles()
+        Dim d = TwoFiles()
         UI.Run(Sub()
                    Dim f = UI.Open(d, "a.txt")
                    DateFiles.My.Settings.年月書式 = "yyyy_MM"

@@ -1,9 +1,5 @@
 Public Class NewFileTests
 
-    Private Shared Function Items(ByVal f As Form1) As String()
-        Return f.ListBoxFiles.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
-    End Function
-
     Private Shared Sub Pattern(ByVal n As Form新規作成, ByVal text As String)
         CType(UI.Field(n, "TextBox前付加文字列"), TextBox).Text = ""
         CType(UI.Field(n, "TextBox後付加文字列"), TextBox).Text = ""

@@ -40,20 +40,9 @@ Public Class PatternTests
         Assert.Equal(#2/3/2024#, r.指定日付)
     End Sub
 
-    Private Shared Function Items(ByVal f As Form1) As String()
-        Return f.ListBoxFiles.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
-    End Function
-
-    Private Shared Function Twofiles() As String
-        Dim d = NewFolder()
-        File.WriteAllText(Path.Combine(d, "a.txt"), "x")
-        File.WriteAllText(Path.Combine(d, "b.txt"), "x")
-        Return d
-    End Function
-
     <Fact>
     Public Sub DateRenameRenamesTheFileAfterTheClickedDay()
-        Dim d = Twofiles()
+        Dim d = TwoFiles()
         UI.Run(Sub()
                    Dim f = UI.Open(d, "a.txt")
                    f.ComboBox日付実行モード.Text = "ファイル名変更"
@@ -85,7 +74,7 @@ Public Class PatternTests
 
     <Fact>
     Public Sub BulkRenameNumbersTheFilesAndPutsThemBackWhenOneFails()
-        Dim d = Twofiles()
+        Dim d = TwoFiles()
         File.WriteAllText(Path.Combine(d, "c.jpg"), "x")
         UI.Run(Sub()
                    Dim f = UI.Open(d)
@@ -116,7 +105,7 @@ Public Class PatternTests
 
     <Fact>
     Public Sub PatternListsAreEditedAndKeptAcrossStarts()
-        Dim d = Twofiles()
+        Dim d = TwoFiles()
         Dim settingFile = Path.Combine(DateFiles.My.Application.Info.DirectoryPath, "DateFilesSetting.xml")
         Try
             UI.Run(Sub()

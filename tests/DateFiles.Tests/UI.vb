@@ -170,6 +170,19 @@ Public Module UI
         Raise(f.ListBox日付, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
     End Sub
 
+    ' The main window's file list as it reads.
+    Public Function Items(ByVal f As Form1) As String()
+        Return f.ListBoxFiles.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
+    End Function
+
+    ' A new folder holding a.txt and b.txt.
+    Public Function TwoFiles() As String
+        Dim d = NewFolder()
+        File.WriteAllText(Path.Combine(d, "a.txt"), "x")
+        File.WriteAllText(Path.Combine(d, "b.txt"), "x")
+        Return d
+    End Function
+
     ' A new empty folder for one test.
     Public Function NewFolder() As String
         Dim p = Path.Combine(Path.GetTempPath(), "DateFilesTest", Guid.NewGuid().ToString("N"))
