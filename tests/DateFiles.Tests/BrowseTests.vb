@@ -49,11 +49,7 @@ Public Class BrowseTests
 
     <Fact>
     Public Sub SisterButtonsStepThroughSiblingFolders()
-        Dim root = NewFolder()
-        For Each n In {"a", "b", "c"}
-            Directory.CreateDirectory(Path.Combine(root, n))
-        Next
-        Dim order = Directory.GetDirectories(root)
+        Dim order = UI.Siblings()
         UI.Run(Sub()
                    Dim f = UI.Open(order(1))
                    f.Button妹.PerformClick()

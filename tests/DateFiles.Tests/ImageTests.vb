@@ -146,17 +146,19 @@ Public Class ImageTests
         Return p
     End Function
 
-    ' Drives the crop form's own mouse steps: a frame at p0, tilted toward p1, sized to corner p2,
-    ' then cut; returns the picture the save form was handed.
-    Private Shared Function Cut(ByVal c As Form画像回転切取, ByVal p0 As Point, ByVal p1 As Point, ByVal p2 As Point, ByVal saveTo As String, Optional ByRef angle As Double = 0) As Bitmap
+    ' Drives the crop form's own mouse steps, in image pixels: a frame at (x, y), tilted toward
+    ' (x, y) + to1, sized to corner (x, y) + to2, then cut; returns the picture the save form was handed.
+    Private Shared Function Cut(ByVal c As Form画像回転切取, ByVal x As Double, ByVal y As Double, ByVal to1 As SizeF, ByVal to2 As SizeF, ByVal saveTo As String, Optional ByRef angle As Double = 0) As Bitmap
         Dim cutImage As Bitmap = Nothing
-        Dim move = Sub(p As Point) UI.Raise(c.PictureBox0, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0))
+        Dim box = CType(UI.Field(c, "表現枠"), Rectangle)
+        Dim rate = CDbl(UI.Field(c, "img表示率"))
+        Dim move = Sub(px As Double, py As Double) UI.Raise(c.PictureBox0, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, box.X + CInt(px * rate), box.Y + CInt(py * rate), 0))
         Dim click = Sub() UI.Raise(c.PictureBox0, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        move(p0) : click()
-        move(p1)
+        move(x, y) : click()
+        move(x + to1.Width, y + to1.Height)
         angle = CDbl(UI.Field(c, "基準傾斜角")) * 180 / Math.PI
         click()
-        move(p2)
+        move(x + to2.Width, y + to2.Height)
         UI.OnDialog(Of Form画像保存)(Sub(s)
                                      cutImage = New Bitmap(s.PictureBox1.Image)
                                      s.ComboBoxフォルダ.Text = saveTo
@@ -178,10 +180,7 @@ Public Class ImageTests
                    Dim result As Bitmap = Nothing
                    Dim closed As Boolean
                    UI.OnDialog(Of Form画像回転切取)(Sub(c)
-                                                   Dim box = CType(UI.Field(c, "表現枠"), Rectangle)
-                                                   Dim rate = CDbl(UI.Field(c, "img表示率"))
-                                                   Dim p0 = box.Location + New Size(CInt(20 * rate), CInt(10 * rate))
-                                                   result = Cut(c, p0, p0 + New Size(CInt(100 * rate), 0), p0 + New Size(CInt(60 * rate), CInt(30 * rate)), d)
+                                                   result = Cut(c, 20, 10, New SizeF(100, 0), New SizeF(60, 30), d)
                                                    closed = Not c.Visible
                                                End Sub)
                    f.切取保存ToolStripMenuItem.PerformClick()
@@ -206,13 +205,9 @@ Public Class ImageTests
                    Dim result As Bitmap = Nothing
                    Dim sizes As New List(Of Size)
                    UI.OnDialog(Of Form画像回転切取)(Sub(c)
-                                                   Dim box = CType(UI.Field(c, "表現枠"), Rectangle)
-                                                   Dim rate = CDbl(UI.Field(c, "img表示率"))
-                                                   Dim s = Function(x As Double, y As Double) New Size(CInt(x * rate), CInt(y * rate))
-                                                   Dim p0 = box.Location + s(50, 20)
                                                    ' 45 degrees; corner 2 at (60, 30) along the tilted sides
                                                    Dim angle As Double
-                                                   result = Cut(c, p0, p0 + s(40, 40), p0 + s((60 - 30) / Math.Sqrt(2), (60 + 30) / Math.Sqrt(2)), NewFolder(), angle)
+                                                   result = Cut(c, 50, 20, New SizeF(40, 40), New SizeF(CSng((60 - 30) / Math.Sqrt(2)), CSng((60 + 30) / Math.Sqrt(2))), NewFolder(), angle)
                                                    Assert.Equal(45.0, angle, 0)
                                                    c.右90度回転ToolStripMenuItem.PerformClick()
                                                    sizes.Add(c.PictureBox0.Image.Size)

@@ -27,15 +27,11 @@ Public Class RuleTests
 
     <Fact>
     Public Sub SiblingFoldersWrapBothWaysAndADriveRootStays()
-        Dim root = NewFolder()
-        For Each n In {"a", "b", "c"}
-            Directory.CreateDirectory(Path.Combine(root, n))
-        Next
-        Dim order = Directory.GetDirectories(root)
+        Dim order = UI.Siblings()
         Assert.Equal(order(1), Form1.フォルダ姉妹達.妹(order(0)))
         Assert.Equal(order(0), Form1.フォルダ姉妹達.妹(order(2)))
         Assert.Equal(order(2), Form1.フォルダ姉妹達.姉(order(0)))
-        Dim driveRoot = Path.GetPathRoot(root)
+        Dim driveRoot = Path.GetPathRoot(order(0))
         Assert.Equal(driveRoot, Form1.フォルダ姉妹達.妹(driveRoot))
     End Sub
 End Class

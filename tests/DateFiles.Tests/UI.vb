@@ -183,6 +183,15 @@ Public Module UI
         Return d
     End Function
 
+    ' Three sibling folders, in the order the file system lists them.
+    Public Function Siblings() As String()
+        Dim root = NewFolder()
+        For Each n In {"a", "b", "c"}
+            Directory.CreateDirectory(Path.Combine(root, n))
+        Next
+        Return Directory.GetDirectories(root)
+    End Function
+
     ' A new empty folder for one test.
     Public Function NewFolder() As String
         Dim p = Path.Combine(Path.GetTempPath(), "DateFilesTest", Guid.NewGuid().ToString("N"))
