@@ -80,7 +80,7 @@ Public Module UI
         timers.Add(timer)
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible Then
+                                       If TypeOf f Is T AndAlso IsShown(f) Then
                                            timer.Stop()
                                            Try
                                                act(DirectCast(f, T))
@@ -95,13 +95,19 @@ Public Module UI
         timer.Start()
     End Sub
 
+    ' Mono pumps messages while a dialog's window maps, before Shown, and ignores Close while another
+    ' modal form is still the active one: a dialog closed before then stays open.
+    Private Function IsShown(ByVal f As Form) As Boolean
+        Return f.Visible AndAlso Form.ActiveForm Is f AndAlso CBool(GetType(Form).GetField("shown_raised", Any).GetValue(f))
+    End Function
+
     ' Answers the next message box by clicking the button whose text starts with answer.
     Public Sub Answer(ByVal answer As String)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         timers.Add(timer)
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
-                                       If f.GetType().Name = "MessageBoxForm" Then
+                                       If f.GetType().Name = "MessageBoxForm" AndAlso IsShown(f) Then
                                            For Each c As Control In f.Controls
                                                If TypeOf c Is Button AndAlso c.Text.Replace("&", "").StartsWith(answer) Then
                                                    timer.Stop()
