@@ -287,6 +287,11 @@ Partial Public Class Form1
         AddHandler Watcher.Renamed, AddressOf watcher_Changed
 
     End Sub
+    ' ファイルとしても、先頭に空白の付いたフォルダとしても探す
+    Private Function 一覧に有る(ByVal fileName As String) As Boolean
+        Return ListBoxFiles.Items.Contains(fileName) OrElse ListBoxFiles.Items.Contains(" " & fileName)
+    End Function
+
     Private Sub watcher_Changed(ByVal source As Object, ByVal e As IO.FileSystemEventArgs)
         Dim fileName As String = e.Name
         Dim ix As Integer
@@ -294,7 +299,7 @@ Partial Public Class Form1
             Case WatcherChangeTypes.Created
                 '変更の種類はファイルが作成された
                 ' Mono reports a rename as Deleted and Created; a name this program already put in the list stays once.
-                If ListBoxFiles.Items.Contains(fileName) OrElse ListBoxFiles.Items.Contains(" " & fileName) Then Exit Sub
+                If 一覧に有る(fileName) Then Exit Sub
                 Dim atr As IO.FileAttributes
                 atr = IO.File.GetAttributes(e.FullPath)
                 If (atr And IO.FileAttributes.Directory) = IO.FileAttributes.Directory Then
@@ -312,7 +317,7 @@ Partial Public Class Form1
             Case WatcherChangeTypes.Deleted
                 '変更の種類はフォルダが削除された
                 ' The old name of a rename (Mono) is no longer listed, and the selection stays.
-                If Not ListBoxFiles.Items.Contains(fileName) AndAlso Not ListBoxFiles.Items.Contains(" " & fileName) Then Exit Sub
+                If Not 一覧に有る(fileName) Then Exit Sub
                 ix = ListBoxFiles.SelectedIndex
                 ' A deleted item can no longer be checked for being a folder, so both the plain
                 ' and the space-prefixed names are removed. Removing a name that is not listed
