@@ -488,6 +488,11 @@ Partial Public Class Form1
     Private Sub 選択ファイルの実行(動詞 As String)
 
         Dim fpath As String = Path.Combine(対象フォルダ, 選択ファイル名)
+        ' Off Windows no verb can be passed on: the desktop's opener opens the file.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            外部実行(fpath)
+            Exit Sub
+        End If
 
         Try
             'ProcessStartInfoオブジェクトを作成する

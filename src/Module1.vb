@@ -48,7 +48,12 @@ Module Module1
 
     Public Sub 外部実行(ByVal pathFile)
         Try
-            Process.Start(pathFile)
+            ' Off Windows the shell cannot open a document or folder: the desktop's opener does.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                Process.Start("xdg-open", """" & pathFile & """")
+            Else
+                Process.Start(pathFile)
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
