@@ -124,9 +124,9 @@ Partial Public Class Form1
                 End If
         End Select
     End Sub
-    ' ピクチャーボックスにフォーカスがある時は X・V・C をボタンのニーモニックに取られず Form1_KeyPress へ回す
+    ' ピクチャーボックスにフォーカスがある時は Alt の無い X・V・C をボタンのニーモニックに取られず Form1_KeyPress へ回す
     Protected Overrides Function ProcessMnemonic(ByVal charCode As Char) As Boolean
-        If PictureBox1.Focused Then Return False
+        If PictureBox1.Focused AndAlso (Control.ModifierKeys And Keys.Alt) = 0 Then Return False
         Return MyBase.ProcessMnemonic(charCode)
     End Function
 #Region "設定"
@@ -405,9 +405,11 @@ Partial Public Class Form1
         ファイル数 = 0
 
         Try
+            ' A root such as "/" already ends in a separator: another "\" would make it a UNC path.
+            Dim 読込先 As String = If(対象フォルダ.EndsWith(IO.Path.DirectorySeparatorChar), 対象フォルダ, 対象フォルダ + "\")
             '取得
             Dim files() As String = _
-                  IO.Directory.GetFiles(対象フォルダ + "\")
+                  IO.Directory.GetFiles(読込先)
 
             Dim cmp As System.Collections.IComparer = New 数値含文字列比較
 
@@ -449,7 +451,7 @@ Partial Public Class Form1
             Dim fname As String
             Dim atr2 As IO.FileAttributes
 
-            folders = IO.Directory.GetDirectories(対象フォルダ + "\")
+            folders = IO.Directory.GetDirectories(読込先)
             If folders.Length > 0 Then
                 For Each folder In folders
                     fname = IO.Path.GetFileName(folder)

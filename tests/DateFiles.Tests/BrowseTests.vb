@@ -48,6 +48,16 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
+    Public Sub UpFromAFolderBelowTheRootListsTheRoot()
+        UI.Run(Sub()
+                   Dim f = UI.Open("/tmp")
+                   f.Button上位フォルダ.PerformClick()
+                   Assert.Equal("/", UI.Field(f, "対象フォルダ"))
+                   Assert.Equal(" tmp", f.ListBoxFiles.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SisterButtonsStepThroughSiblingFolders()
         Dim order = UI.Siblings()
         UI.Run(Sub()

@@ -40,7 +40,14 @@ Public Class ImageTests
                    Assert.Equal(Color.Red.ToArgb(), Shown(f).GetPixel(39, 0).ToArgb())
                    f.左右反転GToolStripMenuItem.PerformClick()
                    Assert.Equal(Color.Red.ToArgb(), Shown(f).GetPixel(0, 0).ToArgb())
+                   Assert.True(f.PictureBox1.Focused)
                End Sub)
+        ' The buttons' Alt keys still work: Alt+A goes up. They come from the X server (Mono's SendKeys
+        ' sends no Alt) and are handled by the program's own message loop, with Alt held.
+        Process.Start("xdotool", "keydown alt key a").WaitForExit()
+        Threading.Thread.Sleep(500)
+        Process.Start("xdotool", "keyup alt").WaitForExit()
+        UI.Run(Sub() Assert.Equal(Path.GetDirectoryName(d), UI.Field(UI.Main, "対象フォルダ")))
     End Sub
 
     <Fact>
