@@ -14,10 +14,17 @@ Public Class Class文字列置換
     Private Const 開 As Char = ChrW(&HE000)
     Private Const 閉 As Char = ChrW(&HE001)
 
+    ' 渡された日付と連番はこの名前だけに使い、呼び出し側が置いた指定日付・連番(原型の本文置換に使う)は変えない
     Public Function ファイル名置換(ByVal 定義文字列 As String, ByVal 指定日付 As Date, ByVal 連番 As Integer) As String
+        Dim 元日付 As Date = Me.指定日付, 元連番 As Integer = Me.連番
         Me.指定日付 = 指定日付
         Me.連番 = 連番
-        Return ファイル名検査修正(文字列置換(定義文字列))
+        Try
+            Return ファイル名検査修正(文字列置換(定義文字列))
+        Finally
+            Me.指定日付 = 元日付
+            Me.連番 = 元連番
+        End Try
     End Function
 
     Public Function 文字列置換(ByVal 文字列 As String) As String

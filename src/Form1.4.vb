@@ -342,7 +342,18 @@ Partial Public Class Form1
 			.ShowDialog()
 			If .中止フラグ = False Then
 				Dim 新ファイル名 As String = .TextBox新ファイル名.Text
+				Dim 元パス As String = Path.Combine(対象フォルダ, 選択ファイル名)
 				ファイル名変更処理(新ファイル名)
+				' 変更できたら、Time stamp 変更でチェックされた日時を指定日付にする(Directory の設定はファイルにも効く)
+				If Not File.Exists(元パス) AndAlso Not Directory.Exists(元パス) Then
+					Dim 新パス As String = Path.Combine(対象フォルダ, 新ファイル名)
+					Try
+						If .CheckBox作成日時.Checked Then Directory.SetCreationTime(新パス, 指定日付)
+						If .CheckBox更新日時.Checked Then Directory.SetLastWriteTime(新パス, 指定日付)
+					Catch ex As Exception
+						MsgBox(ex.Message, , "タイムスタンプ変更")
+					End Try
+				End If
 				ListBox日付マウス位置設定()
 				'クリップボードに保存
 				SetFileクリップ("MOVE", Path.Combine(対象フォルダ, 新ファイル名))
@@ -528,8 +539,7 @@ Partial Public Class Form1
 	End Sub
 
 	Private Sub ListBox月リスト_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ListBox月リスト.SelectedIndexChanged
-		ファイル名変更処理(ListBox月リスト.Text & Path.GetExtension(選択ファイル名))
-
+		' 名前の変更はクリックのダイアログで一度だけ行う
 	End Sub
 
 	Private Sub ListBox年月マウス位置設定()

@@ -14,7 +14,8 @@ Public Class Form新規作成
         ComboBoxフォルダ.DataSource = C設定.DS.Tables("Folders")
         ComboBoxフォルダ.Text = 保存先
         Me.原型ファイルリスト作成()
-        ComboBox原型ファイル.SelectedItem = My.Settings.fm原型ファイル
+        ' 保存した原型が一覧に無ければ先頭(フォルダ)のまま。Mono は一覧に無い SelectedItem で選択を外す
+        If ComboBox原型ファイル.Items.Contains(My.Settings.fm原型ファイル) Then ComboBox原型ファイル.SelectedItem = My.Settings.fm原型ファイル
         ComboBox_Format.Text = My.Settings.fmFormat
         Me.フォルダVisible設定()
         マウスカーソル位置指定(Me.Button新規作成)

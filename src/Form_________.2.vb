@@ -16,14 +16,15 @@ Public Class Form日付ファイル名変更
         ' Starts as cancelled so that closing the window any other way than the rename button is
         ' treated as a cancel; only Buttonファイル名変更 clears it.
         Me.中止フラグ = True
+        ' Keeps the dot, e.g. "report.xlsx" gives ".xlsx", or "" when there is none. It is
+        ' appended after the name check, so the check never alters the extension. Set first:
+        ' under Mono the TextChanged below already builds the name.
+        Me.拡張子 = System.IO.Path.GetExtension(CM置換.選択ファイル名)
         'DataSource
         Me.ComboBox_Format.DataSource = Form1.DataSet設定.Tables("Format文字列")
         'テキスト
         Me.ComboBox_Format.Text = My.Settings.fnFormat
         Me.TextBoxファイル.Text = CM置換.選択ファイル名
-        ' Keeps the dot, e.g. "report.xlsx" gives ".xlsx", or "" when there is none. It is
-        ' appended after the name check, so the check never alters the extension.
-        Me.拡張子 = System.IO.Path.GetExtension(CM置換.選択ファイル名)
 
         Me.Text = "指定日付:" & CM置換.指定日付.ToString("yyyy/MM/dd")
         'マウスカーソルを移動する

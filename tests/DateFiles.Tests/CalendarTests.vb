@@ -137,9 +137,9 @@ Public Class CalendarTests
                    Assert.EndsWith("_01", first)
                    f.前年ToolStripMenuItem.PerformClick()
                    Assert.Equal(2023, CInt(f.NumericUpDown年.Value))
+                   ' A click renames the selected file once, through the dialog; 中止 renames nothing.
                    Dim march = CStr(f.ListBox月リスト.Items(2))
                    f.ListBox月リスト.SelectedIndex = 2
-                   Assert.True(File.Exists(Path.Combine(d, march & ".txt")))
                    Dim offered As String = Nothing
                    UI.OnDialog(Of Formファイル名変更)(Sub(r)
                                                      offered = r.TextBox新ファイル名we.Text & r.TextBox拡張子.Text
@@ -147,6 +147,10 @@ Public Class CalendarTests
                                                  End Sub)
                    UI.Raise(f.ListBox月リスト, "OnClick", EventArgs.Empty)
                    Assert.Equal(march & ".txt", offered)
+                   Assert.Equal({"a.txt", "b.txt"}, Directory.GetFiles(d).Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x).ToArray())
+                   UI.OnDialog(Of Formファイル名変更)(Sub(r) r.Button実行.PerformClick())
+                   UI.Raise(f.ListBox月リスト, "OnClick", EventArgs.Empty)
+                   Assert.Equal({"b.txt", march & ".txt"}, Directory.GetFiles(d).Select(Function(x) Path.GetFileName(x)).OrderBy(Function(x) x).ToArray())
                    f.日付リストToolStripMenuItem.PerformClick()
                End Sub)
     End Sub

@@ -50,6 +50,40 @@ Public Class NewFileTests
     End Sub
 
     <Fact>
+    Public Sub FirstStartMakesAFolderAndACancelledPeriodLeavesTheClickedDay()
+        Dim d = NewFolder()
+        UI.Run(Sub()
+                   Dim f = UI.Open(d)
+                   f.ComboBox日付実行モード.Text = "ファイル新規作成"
+                   DateFiles.My.Settings.fm原型ファイル = "フォルダ" ' the template saved before any choice
+                   UI.OnDialog(Of Form新規作成)(Sub(n)
+                                               n.CheckBox別フォルダ保存.Checked = False
+                                               Assert.Equal(" フォルダ", n.ComboBox原型ファイル.SelectedItem)
+                                               Pattern(n, "<指定日:yyyy_MM_dd>")
+                                               n.Button新規作成.PerformClick()
+                                           End Sub)
+                   UI.ClickDay(f, 2026, 12, 9)
+                   Assert.True(Directory.Exists(Path.Combine(d, "2026_12_09")))
+                   Dim periodStart As Date
+                   UI.OnDialog(Of Form新規作成)(Sub(n)
+                                               n.ComboBox原型ファイル.SelectedItem = "メモ.txt"
+                                               Pattern(n, "<指定日:yyyy_MM_dd>")
+                                               UI.OnDialog(Of Form期間一括作成)(Sub(p) CType(UI.Field(p, "Button中止"), Button).PerformClick())
+                                               n.Button期間指定一括作成.PerformClick()
+                                               UI.OnDialog(Of Form期間一括作成)(Sub(p)
+                                                                               periodStart = p.DateTimePicker開始日.Value
+                                                                               CType(UI.Field(p, "Button中止"), Button).PerformClick()
+                                                                           End Sub)
+                                               n.Button期間指定一括作成.PerformClick()
+                                               n.Button新規作成.PerformClick()
+                                           End Sub)
+                   UI.ClickDay(f, 2026, 12, 10)
+                   Assert.Equal(#12/10/2026#, periodStart.Date)
+                   Assert.StartsWith("2026年12月10日", File.ReadAllText(Path.Combine(d, "2026_12_10.txt")))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnotherFolderTakesTheNewFile()
         Dim d = NewFolder(), other = NewFolder()
         UI.Run(Sub()

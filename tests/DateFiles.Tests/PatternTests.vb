@@ -34,10 +34,10 @@ Public Class PatternTests
     End Sub
 
     <Fact>
-    Public Sub FileNameReplaceSetsDateAndNumberAndWidensForbiddenCharacters()
-        Dim r As New Class文字列置換 With {.選択ファイル名 = "a.txt"}
+    Public Sub FileNameReplaceUsesItsDateAndNumberAndWidensForbiddenCharacters()
+        Dim r As New Class文字列置換 With {.選択ファイル名 = "a.txt", .指定日付 = #12/10/2026#}
         Assert.Equal("2024／02／03_012", r.ファイル名置換("<指定日:yyyy/MM/dd>_<連番:000>", #2/3/2024#, 12))
-        Assert.Equal(#2/3/2024#, r.指定日付)
+        Assert.Equal(#12/10/2026#, r.指定日付)
     End Sub
 
     <Fact>
@@ -59,6 +59,8 @@ Public Class PatternTests
                    Assert.True(File.Exists(Path.Combine(d, "p_2024_01_08_a.txt")))
                    Assert.Equal({".   2 file", "p_2024_01_08_a.txt", "b.txt"}, Items(f))
                    Assert.Equal("b.txt", f.ListBoxFiles.Text)
+                   ' the ticked Time stamp boxes put the clicked day on the renamed file
+                   Assert.Equal(#1/8/2024#, File.GetLastWriteTime(Path.Combine(d, "p_2024_01_08_a.txt")))
                    Assert.Equal({Path.Combine(d, "p_2024_01_08_a.txt")}, CType(Clipboard.GetData(DataFormats.FileDrop), String()))
                    ' the cut is pasted into another folder
                    Dim other = NewFolder()
@@ -69,6 +71,18 @@ Public Class PatternTests
                    UI.OnDialog(Of Form日付ファイル名変更)(Sub(dlg) dlg.Button中止.PerformClick())
                    UI.ClickDay(f, 2024, 1, 9)
                    Assert.True(File.Exists(Path.Combine(d, "b.txt")))
+                   ' opened with an empty remembered pattern, the name built from the list's first
+                   ' pattern still carries the extension
+                   DateFiles.My.Settings.fnFormat = ""
+                   Dim first = f.DataSet設定.Tables("Format文字列").Rows(0)
+                   first("str") = "<指定日:MMdd>_<名前>"
+                   UI.OnDialog(Of Form日付ファイル名変更)(Sub(dlg)
+                                                      shown = dlg.TextBox新ファイル名.Text
+                                                      dlg.Button中止.PerformClick()
+                                                  End Sub)
+                   UI.ClickDay(f, 2024, 1, 9)
+                   first("str") = ""
+                   Assert.Equal("0109_b.txt", shown)
                End Sub)
     End Sub
 
