@@ -311,7 +311,9 @@ Module Module1
         Public Sub addFolder(ByVal フォルダ As String)
 
             With DS.Tables("Folders")
-                Dim dv As DataView = .DefaultView
+                ' 一覧の DataGridView が DefaultView に残す未確定の空行を数えないよう、別のビューで探す。
+                ' 追加は変更として残し、終了時の書込で保存する
+                Dim dv As New DataView(DS.Tables("Folders"))
                 dv.RowFilter = "Folder='" + Replace(フォルダ, "'", "''") + "'"
                 If dv.Count = 0 Then
                     Dim dr As DataRow = .NewRow
@@ -319,7 +321,6 @@ Module Module1
                     dr("Folder") = フォルダ
                     .Rows.Add(dr)
                 End If
-                .AcceptChanges()
                 dv.RowFilter = Nothing
             End With
         End Sub

@@ -58,6 +58,30 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
+    Public Sub RegisteredFoldersAreAddedOnceAndKeptAcrossStarts()
+        Dim kappa = NewFolder(), lambda = NewFolder()
+        Dim settingFile = Path.Combine(DateFiles.My.Application.Info.DirectoryPath, "DateFilesSetting.xml")
+        Try
+            UI.Run(Sub()
+                       Dim f = UI.Main
+                       For Each folder In {kappa, lambda, kappa}
+                           UI.Open(folder)
+                           UI.Answer("Yes")
+                           UI.OnDialog(Of FormFolders)(Sub(g) g.Close())
+                           f.フォルダ登録ToolStripMenuItem.PerformClick()
+                       Next
+                       f.Close()
+                       Dim folders = UI.Main.DataSet設定.Tables("Folders").Rows.Cast(Of DataRow).Select(Function(r) r("Folder").ToString()).ToList()
+                       Assert.Equal(1, folders.Where(Function(x) x = kappa).Count())
+                       Assert.Equal(1, folders.Where(Function(x) x = lambda).Count())
+                       Assert.DoesNotContain("", folders)
+                   End Sub)
+        Finally
+            File.Delete(settingFile)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SisterButtonsStepThroughSiblingFolders()
         Dim order = UI.Siblings()
         UI.Run(Sub()
