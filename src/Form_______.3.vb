@@ -1,8 +1,30 @@
 Public Class Form定義文字列編集
+    ' Mono の DataGridView は新しい行(*)への入力で落ちるため、その行は出さず、末尾の空行に書いて追加する
+    Private 追加行 As DataRow
 
     Private Sub Form定義文字列編集_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Edits go straight into Form1's settings dataset.
         Me.BindingSource1.DataSource = Form1.DataSet設定
+        DataGridViewFormat文字列.AllowUserToAddRows = False
+        空行追加()
+    End Sub
+
+    ' 末尾の行が埋まっていれば、次を書く空行を足す
+    Private Sub 空行追加()
+        With BindingSource1
+            If .Count = 0 OrElse CType(.Item(.Count - 1), DataRowView)("str").ToString() <> "" Then
+                追加行 = CType(.DataSource, DataSet).Tables(.DataMember).Rows.Add("")
+            End If
+        End With
+    End Sub
+
+    Private Sub DataGridViewFormat文字列_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridViewFormat文字列.CellEndEdit
+        空行追加()
+    End Sub
+
+    ' 使われなかった空行は残さない
+    Private Sub Form定義文字列編集_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        If 追加行 IsNot Nothing AndAlso 追加行.RowState = DataRowState.Added AndAlso 追加行("str").ToString() = "" Then 追加行.Delete()
     End Sub
 
     Private Sub Button説明_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button説明.Click
@@ -11,9 +33,10 @@ Public Class Form定義文字列編集
     End Sub
 
     Private Sub Button登録_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button登録.Click
-        ' Tab moves focus out of the grid so that a cell still being edited is committed to the
-        ' bound row before the form closes.
-        SendKeys.SendWait("{Tab}")
+        ' A cell still being edited is committed to the bound row before the form closes. Under
+        ' Mono a Tab sent with SendKeys commits nothing, so the grid and the row are ended here.
+        DataGridViewFormat文字列.EndEdit()
+        BindingSource1.EndEdit()
         Me.Close()
     End Sub
 

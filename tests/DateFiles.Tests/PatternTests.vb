@@ -130,20 +130,23 @@ Public Class PatternTests
                                UI.OnDialog(Of Form定義文字列編集)(
                                    Sub(ed)
                                        Assert.Equal("Format文字列", ed.BindingSource1.DataMember)
-                                       ' a row typed into the grid's last line
-                                       CType(ed.BindingSource1.DataSource, DataSet).Tables(ed.BindingSource1.DataMember).Rows.Add("<名前>_new")
                                        Dim g = ed.DataGridViewFormat文字列
                                        Dim k = g.Rows.Count - 2
+                                       Dim last = g.Rows(k).Cells(0).Value
                                        g.ClearSelection()
                                        g.Rows(k).Cells(0).Selected = True
                                        ed.Button上へ移動.PerformClick()
-                                       Assert.Equal("<名前>_new", g.Rows(k - 1).Cells(0).Value)
+                                       Assert.Equal(last, g.Rows(k - 1).Cells(0).Value)
                                        ed.Button下へ移動.PerformClick()
-                                       Assert.Equal("<名前>_new", g.Rows(k).Cells(0).Value)
+                                       Assert.Equal(last, g.Rows(k).Cells(0).Value)
+                                       ' a pattern is typed into the empty last row; 登録 keeps the cell still being edited
+                                       g.CurrentCell = g.Rows(k + 1).Cells(0)
+                                       g.BeginEdit(True)
+                                       g.EditingControl.Text = "<名前>_new"
                                        ed.Button登録.PerformClick()
                                    End Sub)
                                dlg.Button文字列登録.PerformClick()
-                               Assert.Contains("<名前>_new", DateFiles.My.MyProject.Forms.Form1.DataSet設定.Tables("Format文字列").Rows.Cast(Of DataRow).Select(Function(r) r("str").ToString()))
+                               Assert.Equal("<名前>_new", DateFiles.My.MyProject.Forms.Form1.DataSet設定.Tables("Format文字列").Rows.Cast(Of DataRow).Last()("str"))
                                Assert.Contains("<名前>_new", CType(UI.Field(dlg, "ComboBox_Format"), ComboBox).Items.Cast(Of DataRowView).Select(Function(r) CStr(r("str"))))
                                dlg.Button中止.PerformClick()
                            End Sub)
