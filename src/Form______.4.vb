@@ -235,8 +235,10 @@ Public Class Form画像回転切取
         Dim dy As Double = 今回位置.Y - 基準点.Y
         Dim cos As Double = Math.Cos(基準傾斜角)
         Dim sin As Double = Math.Sin(基準傾斜角)
-        傾width = Math.Max(1, CInt(dx * cos + dy * sin))
-        傾height = Math.Max(1, CInt(-dx * sin + dy * cos))
+        ' 枠は画像の1ピクセルより小さくしない。拡大表示では画面の1点が画像の1ピクセルに満たない
+        Dim 最小 As Integer = CInt(Math.Ceiling(Math.Max(1, img表示率)))
+        傾width = Math.Max(最小, CInt(dx * cos + dy * sin))
+        傾height = Math.Max(最小, CInt(-dx * sin + dy * cos))
         傾斜枠設定()
         縦率 = 傾height / 傾width
         情報表示()

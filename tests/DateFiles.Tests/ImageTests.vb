@@ -200,6 +200,10 @@ Public Class ImageTests
                        Assert.Equal(New Size(60, 30), saved.Size)
                    End Using
                    Assert.Equal(New Size(200, 100), f.PictureBox1.Image.Size)
+                   ' a corner dragged above and left of the first one still cuts one image pixel
+                   UI.OnDialog(Of Form画像回転切取)(Sub(c) result = Cut(c, 20, 10, New SizeF(100, 0), New SizeF(-10, -10), NewFolder()))
+                   f.切取保存ToolStripMenuItem.PerformClick()
+                   Assert.Equal(New Size(1, 1), result.Size)
                End Sub)
     End Sub
 
