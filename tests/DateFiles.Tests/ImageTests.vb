@@ -45,7 +45,10 @@ Public Class ImageTests
         ' The buttons' Alt keys still work: Alt+A goes up. They come from the X server (Mono's SendKeys
         ' sends no Alt) and are handled by the program's own message loop, with Alt held.
         Process.Start("xdotool", "keydown alt key a").WaitForExit()
-        Threading.Thread.Sleep(500)
+        Dim until = DateTime.Now.AddSeconds(5)
+        Do While UI.Run(Function() UI.Field(UI.Main, "対象フォルダ")) = d AndAlso DateTime.Now < until
+            Threading.Thread.Sleep(100)
+        Loop
         Process.Start("xdotool", "keyup alt").WaitForExit()
         UI.Run(Sub() Assert.Equal(Path.GetDirectoryName(d), UI.Field(UI.Main, "対象フォルダ")))
     End Sub
