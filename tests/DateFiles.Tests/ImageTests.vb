@@ -24,6 +24,11 @@ Public Class ImageTests
         UI.Run(Sub()
                    Dim f = UI.Open(d, "pic.png")
                    f.Activate()
+                   ' the window manager makes the window active in its own time
+                   Dim activeBy = DateTime.Now.AddSeconds(5)
+                   Do While Form.ActiveForm IsNot f AndAlso DateTime.Now < activeBy
+                       UI.Pump(50)
+                   Loop
                    UI.Raise(f.PictureBox1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                    Assert.True(f.PictureBox1.Focused)
                    SendKeys.SendWait("x")
