@@ -308,33 +308,31 @@ Module Module1
                 End Using
             End If
         End Sub
+        ' 一覧の DataGridView が DefaultView に残す未確定の空行を数えないよう、別のビューでフォルダの行を探す
+        Private Function フォルダ行(ByVal フォルダ As String) As DataView
+            Dim dv As New DataView(DS.Tables("Folders"))
+            dv.RowFilter = "Folder='" + Replace(フォルダ, "'", "''") + "'"
+            Return dv
+        End Function
         Public Sub addFolder(ByVal フォルダ As String)
 
             With DS.Tables("Folders")
-                ' 一覧の DataGridView が DefaultView に残す未確定の空行を数えないよう、別のビューで探す。
                 ' 追加は変更として残し、終了時の書込で保存する
-                Dim dv As New DataView(DS.Tables("Folders"))
-                dv.RowFilter = "Folder='" + Replace(フォルダ, "'", "''") + "'"
-                If dv.Count = 0 Then
+                If フォルダ行(フォルダ).Count = 0 Then
                     Dim dr As DataRow = .NewRow
                     dr("名前") = " "
                     dr("Folder") = フォルダ
                     .Rows.Add(dr)
                 End If
-                dv.RowFilter = Nothing
             End With
         End Sub
         Public Sub delFolder(ByVal フォルダ As String)
 
-            With DS.Tables("Folders")
-                Dim dv As DataView = .DefaultView
-                dv.RowFilter = "Folder='" + Replace(フォルダ, "'", "''") + "'"
+            Dim dv As DataView = フォルダ行(フォルダ)
 
-                If dv.Count >= 1 Then
-                    dv(0).Delete()
-                End If
-                dv.RowFilter = Nothing
-            End With
+            If dv.Count >= 1 Then
+                dv(0).Delete()
+            End If
         End Sub
         Public Sub addStr(ByVal str As String, ByVal tableName As String)
 
