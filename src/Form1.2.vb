@@ -93,7 +93,12 @@ Partial Public Class Form1
 
         Select Case ky
             Case "G"
-                フォルダを開く(対象フォルダ)
+                ' ピクチャーボックスにフォーカスがある時の G は切り取り保存
+                If PictureBox1.Focused Then
+                    切取保存()
+                Else
+                    フォルダを開く(対象フォルダ)
+                End If
             Case Else
 
                 If PictureBox1.Focused Then
@@ -301,7 +306,12 @@ Partial Public Class Form1
                 ' Mono reports a rename as Deleted and Created; a name this program already put in the list stays once.
                 If 一覧に有る(fileName) Then Exit Sub
                 Dim atr As IO.FileAttributes
-                atr = IO.File.GetAttributes(e.FullPath)
+                ' 作ってすぐ消えたものは属性を読めないので、一覧に載せない
+                Try
+                    atr = IO.File.GetAttributes(e.FullPath)
+                Catch ex As IO.IOException
+                    Exit Sub
+                End Try
                 If (atr And IO.FileAttributes.Directory) = IO.FileAttributes.Directory Then
                     ' Folders get a leading space, the same marker フォルダ読込, DrawItem and
                     ' 選択項目からフォルダ移動 use. New entries are appended at the end, not sorted in.
@@ -333,6 +343,12 @@ Partial Public Class Form1
                 End If
 
             Case WatcherChangeTypes.Renamed
+                ' 他のプログラムが変えた名前は、一覧の元の名前(フォルダは先頭に空白)を新しい名前に置き換える
+                Dim 元の名前 As String = DirectCast(e, IO.RenamedEventArgs).OldName
+                ix = ListBoxFiles.Items.IndexOf(元の名前)
+                If ix >= 0 Then ListBoxFiles.Items(ix) = fileName
+                ix = ListBoxFiles.Items.IndexOf(" " & 元の名前)
+                If ix >= 0 Then ListBoxFiles.Items(ix) = " " & fileName
 
                 If fileName = 選択ファイル名 Then
                     ListBoxFiles.SelectedIndex = ListBoxFiles.SelectedIndex
@@ -715,15 +731,18 @@ Partial Public Class Form1
         ' The fill is inset by 1 pixel, leaving a margin and room for the separator line drawn at
         ' the bottom.
         e.Graphics.FillRectangle(brs, e_x + 1, e_y + 1, e_w - 3, e_h - 3)
+        brs.Dispose()
 
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             '反転されている
             Dim boxBgColor As Color = Color.FromArgb(200, 255, 200, 230)
             Dim boxBgBrush = New SolidBrush(boxBgColor)
             e.Graphics.FillRectangle(boxBgBrush, e_x + 1, e_y + 1, e_w - 3, e_h - 3)
+            boxBgBrush.Dispose()
 
             Dim foreColor = Color.FromArgb(255, 255, 50, 240)
             Dim foreThick = New Pen(foreColor, 2)
+            foreThick.Dispose()
 
         End If
 
@@ -742,6 +761,7 @@ Partial Public Class Form1
 
         brs = New SolidBrush(fclr)
         e.Graphics.DrawString(ft, e.Font, brs, New RectangleF(e_index, e_y + 1, e_w, e_h))
+        brs.Dispose()
 
         e.Graphics.DrawLine(Pens.SkyBlue, e_x, (e_y + e_h - 1), e_x + e_w - 2, (e_y + e_h - 1))
 

@@ -116,7 +116,9 @@ Partial Public Class Form1
             Me.Text = 選択ファイルパス & "　 " & サイズ & 画像寸法
 
         Catch ex As Exception
-
+            TextBox表示.BringToFront()
+            TextBox表示.Text = 選択ファイルパス & vbCrLf & ex.Message
+            Me.Text = 選択ファイルパス
         End Try
 
         Call DefoSelect()
@@ -126,6 +128,7 @@ Partial Public Class Form1
     Private Sub ファイル内容表示(ByVal filePath As String)
         ' An empty path blanks the text view and brings it to the front.
         If filePath = "" Then
+            ファイルサイズ = 0 : 画像幅 = 0 : 画像高 = 0
             TextBox表示.BringToFront()
             TextBox表示.Text = ""
             Exit Sub
@@ -157,10 +160,12 @@ Partial Public Class Form1
                     url = getURLfromURLfile(filePath)
                     If url <> "" Then
                         WebBrowser表示.Navigate(url)
+                        urlSave = url
                     End If
                 Case ".htm", ".html"
                     WebBrowser表示.BringToFront()
                     WebBrowser表示.Navigate(filePath)
+                    urlSave = filePath
 
                 Case Else
                     TextBox表示.BringToFront()
@@ -170,7 +175,9 @@ Partial Public Class Form1
                     PictureBoxIcon.BringToFront()
                     Dim Icon As System.Drawing.Icon
                     Icon = System.Drawing.Icon.ExtractAssociatedIcon(filePath)
+                    If PictureBoxIcon.Image IsNot Nothing Then PictureBoxIcon.Image.Dispose()
                     PictureBoxIcon.Image = Icon.ToBitmap()
+                    Icon.Dispose()
             End Select
         End If
 
@@ -180,22 +187,26 @@ Partial Public Class Form1
 
     Private Sub 画像表示(ByVal jpgPath As String)
         表示種別 = "画像"
-        Using fs As New System.IO.FileStream(jpgPath,
-                System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Try
+        Try
+            Using fs As New System.IO.FileStream(jpgPath,
+                    System.IO.FileMode.Open, System.IO.FileAccess.Read)
                 Dim newImage As Bitmap
                 newImage = Bitmap.FromStream(fs)
                 画像幅 = newImage.Width : 画像高 = newImage.Height
                 ' Copying into a new Bitmap lets the image outlive the stream, which closes at End
                 ' Using; an image read straight from a stream needs that stream kept open. It also
                 ' leaves the file unlocked.
+                Dim 前の画像 As Image = PictureBox1.Image
                 PictureBox1.Image = New Bitmap(newImage)
+                If 前の画像 IsNot Nothing Then 前の画像.Dispose()
+                newImage.Dispose()
                 PictureBox1.BringToFront()
-            Catch ex As Exception
-                TextBox表示.BringToFront()
-                TextBox表示.Text = jpgPath & vbCrLf & ex.Message
-            End Try
-        End Using
+            End Using
+        Catch ex As Exception
+            画像幅 = 0 : 画像高 = 0
+            TextBox表示.BringToFront()
+            TextBox表示.Text = jpgPath & vbCrLf & ex.Message
+        End Try
     End Sub
 
     Private Sub テキスト表示(ByVal filePath As String)
@@ -215,8 +226,8 @@ Partial Public Class Form1
 
     Private Sub Web表示(url As String)
         表示種別 = "WEB"
-        ' A URL equal to the last one navigated here is not reloaded; only this method updates
-        ' urlSave.
+        ' A URL equal to the last one navigated is not reloaded; ファイル内容表示 updates urlSave
+        ' too.
         If url <> urlSave Then
             urlSave = url
             WebBrowser表示.Navigate(url)
@@ -254,11 +265,11 @@ Partial Public Class Form1
 
         Dim pNt As New System.Drawing.Point
         With ListBoxFiles
-            pNt.X = .Location.X
+            pNt.X = 0
             ' This finds the bottom edge of the selected row, counting from the first visible row.
             ' For example, SelectedIndex 12, TopIndex 10 and ItemHeight 16 give 48 pixels below
             ' the list's top.
-            pNt.Y = .Location.Y + (.SelectedIndex - .TopIndex + 1) * .ItemHeight
+            pNt.Y = (.SelectedIndex - .TopIndex + 1) * .ItemHeight
             pNt = .PointToScreen(pNt)
         End With
         Me.ContextMenuStripM.Show(pNt)
@@ -609,12 +620,14 @@ Partial Public Class Form1
         Dim moveStream As Object
         Dim moveBytes(3) As Byte
         moveStream = My.Computer.Clipboard.GetData("Preferred DropEffect")
+        ' Without a drop effect the files are copied.
+        If moveStream Is Nothing Then Return "COPY"
         ' Read is late-bound here. The first byte of the drop effect decides the mode: 2 means
-        ' move (cut), and 5 means copy plus link, which is what a copy sets.
+        ' move (cut), 1 means copy, and 5 means copy plus link, which is what a copy here sets.
         moveStream.Read(moveBytes, 0, moveBytes.Length)
         Select Case moveBytes(0)
             Case 2 : dropEffect = "MOVE"
-            Case 5 : dropEffect = "COPY"
+            Case 1, 5 : dropEffect = "COPY"
             Case Else : dropEffect = ""
         End Select
 
@@ -788,6 +801,7 @@ Partial Public Class Form1
             .ShowDialog()
 
             保存用フォルダ = .フォルダ
+            .Dispose()
 
             ' 保存用フォルダ is updated above even when nothing was saved.
             Return .保存実行

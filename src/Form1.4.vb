@@ -260,6 +260,7 @@ Partial Public Class Form1
 		e.Graphics.DrawString(str, e.Font, sb, rect)
 
 		e.Graphics.DrawLine(Pens.LightGreen, w, y + cy - 1, w + cx - 2, y + cy - 1)
+		f.Dispose() : sb.Dispose() : brush1.Dispose()
 
 	End Sub
 
@@ -353,10 +354,10 @@ Partial Public Class Form1
 					Catch ex As Exception
 						MsgBox(ex.Message, , "タイムスタンプ変更")
 					End Try
+					'クリップボードに保存
+					SetFileクリップ("MOVE", 新パス)
 				End If
 				ListBox日付マウス位置設定()
-				'クリップボードに保存
-				SetFileクリップ("MOVE", Path.Combine(対象フォルダ, 新ファイル名))
 			End If
 		End With
 
@@ -733,7 +734,9 @@ Partial Public Class Form1
 					' sibling.
 					ix = Array.IndexOf(姉妹達, Path)
 				Catch ex As Exception
-					ix = -1
+					' 兄弟を読めなければ、このフォルダに留まる
+					姉妹達 = New String() {Path}
+					ix = 0
 				End Try
 
 
@@ -789,7 +792,7 @@ Partial Public Class Form1
 		Public Shared Function pop(ByRef path As String, ByRef 代表 As String) As Boolean
 			Dim id As Integer = 履歴(位置)
 			位置 = 位置 - 1
-			If 位置 < 0 Then 位置 = 位置max
+			If 位置 < 0 Then 位置 = 位置max - 1
 			Return idで調査(id, path, 代表)
 		End Function
 

@@ -87,7 +87,8 @@ Public Class Form画像保存
                     MessageBoxDefaultButton.Button2) _
                     = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
         End If
-        MakeFile(output_file_path)
+        ' 書けなかった時は、画面を開いたまま別の保存先を選べるようにする
+        If Not MakeFile(output_file_path) Then Exit Sub
         保存実行 = True
         Me.Close() ' 終了
     End Sub
@@ -152,7 +153,7 @@ Public Class Form画像保存
         Return If(拡大指示, 縮小率, Math.Min(1, 縮小率))
     End Function
 
-    Private Sub MakeFile(ByVal MakeFilePath As String)
+    Private Function MakeFile(ByVal MakeFilePath As String) As Boolean
         Dim img As Image = Me.PictureBox1.Image
         Dim 幅 As Integer = img.Width
         Dim 高 As Integer = img.Height
@@ -187,6 +188,7 @@ Public Class Form画像保存
             image_file = Nothing
         End If
         Try
+            MakeFile = True
             If 画像種別 = "jpg" Then
                 ' パラメータオブジェクト作成
                 Dim encPrms As New EncoderParameters(1)
@@ -229,11 +231,13 @@ Public Class Form画像保存
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "画像保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MakeFile = False
         End Try
-        ' Only the bitmap made here is disposed; the displayed image stays with the PictureBox.
+        ' Only the bitmaps made here are disposed; the displayed image stays with the PictureBox.
         ' This runs after a caught save error as well.
         If Not 縮小率 = 1 Then image_file.Dispose()
-    End Sub
+        tn.Dispose()
+    End Function
 
     Private Sub jpg画像品質_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles jpg画像品質.Validating
         ' Non-numeric text is replaced with 85 and e.Cancel keeps focus in the box.

@@ -236,7 +236,8 @@ Public Class Form新規作成
             終了日 = .DateTimePicker終了日.Value
             開始日 = .DateTimePicker開始日.Value
             連番 = CInt(Val(.TextBox連番開始番号.Text))
-            作成件数 = 終了日.Subtract(開始日).Days
+            ' 終了日も作るので1日多い
+            作成件数 = 終了日.Subtract(開始日).Days + 1
             ' Only large runs ask for confirmation, and "No" is the default button.
             If 作成件数 > 1000 Then
                 If 作成file <> " フォルダ" Then
@@ -302,6 +303,7 @@ Public Class Form新規作成
             .Text = "新規作成"
             .BindingSource1.DataMember = "新規作成定義"
             .ShowDialog()
+            .Dispose()
         End With
     End Sub
 

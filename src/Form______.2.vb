@@ -19,7 +19,9 @@ Public Class Formフォルダ選択
     End Sub
 
     Private Sub ButtonCancel_Click(sender As Object, e As EventArgs) Handles ButtonCancel.Click
-        ' Cancel empties the list's Text, while OK closes with the selection left as it is.
+        ' Cancel clears the selection and empties the list's Text, while OK closes with the
+        ' selection left as it is.
+        ListBoxFolders.SelectedIndex = -1
         ListBoxFolders.Text = ""
         Me.Close()
     End Sub
@@ -29,7 +31,7 @@ Public Class Formフォルダ選択
     End Sub
 
     Private Sub ListBoxFolders_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBoxFolders.SelectedIndexChanged
-        Me.ButtonCancel.Select()
+        Me.ButtonOK.Select()
     End Sub
 
 End Class

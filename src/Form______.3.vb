@@ -67,6 +67,7 @@ Public Class Form期間一括作成
         Form定義文字列編集.Text = "期間指定一括ファイル作成 定義"
         Form定義文字列編集.BindingSource1.DataMember = "期間指定一括作成定義"
         Form定義文字列編集.ShowDialog()
+        Form定義文字列編集.Dispose()
     End Sub
 
     Private Sub ComboBox_Format_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Format.TextChanged

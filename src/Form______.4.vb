@@ -331,6 +331,7 @@ Public Class Form画像回転切取
             p2 = 四角位置((i + 1) Mod 4) + 表現枠.Location
             Xor線(p1, p2)
         Next
+        pen.Dispose()
     End Sub
     Private Sub Xor線(ByVal p1 As Point, ByVal p2 As Point)
         ' DrawReversibleLine takes screen coordinates, so points go from frame-relative to picture
@@ -374,9 +375,12 @@ Public Class Form画像回転切取
         Me.Text = "" & w & "x" & h & " 角度" & rr
         Select Case 命令
             Case "保存"
-                Return 画像保存(img)
+                Using img
+                    Return 画像保存(img)
+                End Using
             Case "拡張"
                 ' Only "保存" can return True.
+                PictureBox0.Image.Dispose()
                 PictureBox0.Image = img
         End Select
         Return False
@@ -391,6 +395,7 @@ Public Class Form画像回転切取
             .StartPosition = FormStartPosition.CenterParent
             .ShowDialog()
             保存用フォルダ = .フォルダ
+            .Dispose()
             Return .保存実行
         End With
     End Function
@@ -452,7 +457,7 @@ Public Class Form画像回転切取
 
     Private Sub Form画像回転切取_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
         変数設定()
-        四角描画()
+        四角描画表示()
     End Sub
 
     Private Sub 戻るBToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 戻るBToolStripMenuItem.Click

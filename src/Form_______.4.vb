@@ -21,6 +21,8 @@ Public Class Form選択ファイル群
         Me.Close()
     End Sub
     Private Sub CheckedListBoxFiles_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles CheckedListBoxFiles.ItemCheck
+        ' 選択の変わらないチェックでも、状態が変わった後に件数を出し直す(開く前の分は Load が出す)
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf 件数表示))
     End Sub
     Private Sub CheckedListBoxFiles_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CheckedListBoxFiles.MouseMove
         Dim formBound As Rectangle
@@ -50,12 +52,16 @@ Public Class Form選択ファイル群
             Dim img As Image
             If 画像拡張子です(IO.Path.GetExtension(f_path)) Then
                 Try
-                    fs = New System.IO.FileStream(f_path, System.IO.FileMode.Open)
+                    fs = New System.IO.FileStream(f_path, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                     img = Image.FromStream(fs)
-                    PictureBox1.Image = img
-                    fs.Close()
+                    ' 複製を表示し、ファイルを閉じても使えるようにする
+                    If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+                    PictureBox1.Image = New Bitmap(img)
+                    img.Dispose()
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                Finally
+                    If fs IsNot Nothing Then fs.Close()
                 End Try
             End If
         End With
@@ -106,8 +112,8 @@ Public Class Form選択ファイル群
         TextBox件数.Text = CheckedListBoxFiles.CheckedItems.Count & " 件　 " & unit
     End Sub
     ''' <summary>
-    ''' ItemCheck is raised before the new check state is applied, so the count and size are
-    ''' refreshed here, once the state has changed.
+    ''' ItemCheck is raised before the new check state is applied, so it leaves the refresh until
+    ''' after the change; a change of the selection refreshes the count and size here.
     ''' </summary>
     Private Sub CheckedListBoxFiles_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckedListBoxFiles.SelectedValueChanged
         件数表示()

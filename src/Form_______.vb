@@ -18,6 +18,7 @@ Public Class Formタイムスタンプ
         Catch ex As Exception
             MsgBox(ex.Message)
             Me.Close()
+            Exit Sub
         End Try
 
         Dim fm As String = "yyyy年 M月dd日 HH:mm:ss"   ' 日付フォーマット

@@ -113,6 +113,7 @@ Public Class Form日付ファイル名変更
         fm.Text = "日付ファイル名変更 定義"
         fm.BindingSource1.DataMember = "Format文字列"
         fm.ShowDialog()
+        fm.Dispose()
     End Sub
 
 

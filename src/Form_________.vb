@@ -145,6 +145,7 @@ Public Class Formファイル名一括変更
         fb.Text = "一括ファイル名変更 定義"
         fb.BindingSource1.DataMember = "一括変更定義"
         fb.ShowDialog()
+        fb.Dispose()
     End Sub
 
     Private Sub NumericUpDown連番初期値_KeyPress(sender As Object, e As KeyPressEventArgs) Handles NumericUpDown連番初期値.KeyPress

@@ -58,7 +58,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub RegisteredFoldersAreAddedOnceAndKeptAcrossStarts()
+    Public Sub RegisteredFoldersAreAddedOncePickedAndKeptAcrossStarts()
         Dim kappa = NewFolder(), lambda = NewFolder()
         Dim settingFile = Path.Combine(DateFiles.My.Application.Info.DirectoryPath, "DateFilesSetting.xml")
         Try
@@ -69,6 +69,15 @@ Public Class BrowseTests
                            UI.Answer("Yes")
                            UI.OnDialog(Of FormFolders)(Sub(g) g.Close())
                            f.フォルダ登録ToolStripMenuItem.PerformClick()
+                       Next
+                       ' one picked from them opens with OK, not with Cancel
+                       For Each button In {"ButtonCancel", "ButtonOK"}
+                           UI.OnDialog(Of Formフォルダ選択)(Sub(s)
+                                                            s.ListBoxFolders.Text = lambda
+                                                            CType(UI.Field(s, button), Button).PerformClick()
+                                                        End Sub)
+                           f.ToolStripMenuItemフォルダ指定.PerformClick()
+                           Assert.Equal(If(button = "ButtonOK", lambda, kappa), UI.Field(f, "対象フォルダ"))
                        Next
                        f.Close()
                        Dim folders = UI.Main.DataSet設定.Tables("Folders").Rows.Cast(Of DataRow).Select(Function(r) r("Folder").ToString()).ToList()
@@ -95,15 +104,21 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub FilesMadeOrDeletedInTheFolderShowAtOnce()
+    Public Sub FilesMadeRenamedOrDeletedInTheFolderShowAtOnce()
         Dim d = TryFolder()
         UI.Run(Sub()
                    Dim f = UI.Open(d)
                    File.WriteAllText(Path.Combine(d, "new.txt"), "")
                    File.Delete(Path.Combine(d, "a.txt"))
+                   File.Move(Path.Combine(d, "9.jpg"), Path.Combine(d, "8.jpg"))
+                   Directory.Move(Path.Combine(d, "subfolder"), Path.Combine(d, "folder2"))
                    UI.Pump(2000)
                    Assert.Contains("new.txt", Items(f))
                    Assert.DoesNotContain("a.txt", Items(f))
+                   Assert.Equal({True, False, True, False}, {"8.jpg", "9.jpg", " folder2", " subfolder"}.Select(Function(x) Items(f).Contains(x)))
+                   ' a file made and deleted again before the program looks at it is not listed
+                   UI.CallPrivate(f, "watcher_Changed", Nothing, New FileSystemEventArgs(WatcherChangeTypes.Created, d, "gone.txt"))
+                   Assert.DoesNotContain("gone.txt", Items(f))
                End Sub)
     End Sub
 

@@ -110,6 +110,11 @@ Public Class CalendarTests
                                                  End Sub)
                    UI.ClickDay(f, 2024, 3, 6)
                    Assert.Equal(#3/6/2024 8:09:10 AM#, File.GetLastWriteTime(b))
+                   ' with no file chosen yet, as at a first start, the form says why and closes
+                   UI.SetField(f, "選択ファイルパス", Nothing)
+                   UI.Answer("OK")
+                   UI.ClickDay(f, 2024, 3, 7)
+                   Assert.False(Application.OpenForms.OfType(Of Formタイムスタンプ).Any())
                End Sub)
     End Sub
 

@@ -29,11 +29,35 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub CutAndPasteMovesAFileAndAnotherProgramsFilesAreCopied()
+        Dim src = TwoFiles(), d = NewFolder(), other = TwoFiles()
+        UI.Run(Sub()
+                   Dim f = UI.Open(src, "a.txt")
+                   f.ファイル切り取りXToolStripMenuItem.PerformClick()
+                   UI.Open(d)
+                   f.ファイル貼り付けVToolStripMenuItem.PerformClick()
+                   Assert.True(File.Exists(Path.Combine(d, "a.txt")))
+                   Assert.False(File.Exists(Path.Combine(src, "a.txt")))
+                   ' another program's files, with no drop effect and with plain copy (1)
+                   For Each effect In {Nothing, New MemoryStream(New Byte() {1, 0, 0, 0})}
+                       File.Delete(Path.Combine(d, "b.txt"))
+                       Dim data As New DataObject(DataFormats.FileDrop, New String() {Path.Combine(other, "b.txt")})
+                       If effect IsNot Nothing Then data.SetData("Preferred DropEffect", effect)
+                       Clipboard.SetDataObject(data, True)
+                       f.ファイル貼り付けVToolStripMenuItem.PerformClick()
+                       Assert.True(File.Exists(Path.Combine(d, "b.txt")))
+                       Assert.True(File.Exists(Path.Combine(other, "b.txt")))
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DeleteAsksThenMovesToTheTrashAndTheGroupFormDoesNotAsk()
         Dim d = TwoFiles()
         Directory.CreateDirectory(Path.Combine(d, "sub"))
         Dim data = NewFolder(), trash = Path.Combine(data, "Trash")
-        Dim a = Path.Combine(d, "a.txt")
+        Dim a = Path.Combine(d, "a.txt"), c = Path.Combine(d, "c.png")
+        Call New Bitmap(4, 3).Save(c, Imaging.ImageFormat.Png)
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", data)
         Try
             UI.Run(Sub()
@@ -59,12 +83,27 @@ Public Class FileTests
                        Assert.DoesNotContain(" sub", Items(f))
 
                        ' Form選択ファイル群 (a Shift range in the list) deletes the ticked files without a question.
+                       ' It shows a picture that another program holds open for reading, and counts a
+                       ' tick of the selected item.
                        f.ListBoxFiles.SelectedItem = "b.txt"
-                       UI.SetField(f, "旧選択ix", f.ListBoxFiles.SelectedIndex)
-                       UI.OnDialog(Of Form選択ファイル群)(Sub(g) g.Button削除.PerformClick())
+                       UI.SetField(f, "旧選択ix", f.ListBoxFiles.SelectedIndex + 1)
+                       Dim shown As Size, count As String = Nothing
+                       UI.OnDialog(Of Form選択ファイル群)(Sub(g)
+                                                          Using New FileStream(c, FileMode.Open, FileAccess.Read, FileShare.Read)
+                                                              g.CheckedListBoxFiles.SelectedIndex = 1
+                                                          End Using
+                                                          shown = g.PictureBox1.Image.Size
+                                                          g.CheckedListBoxFiles.SetItemChecked(1, False)
+                                                          UI.Pump(100)
+                                                          count = g.TextBox件数.Text
+                                                          g.Button削除.PerformClick()
+                                                      End Sub)
                        UI.CallPrivate(f, "ファイル群処理")
+                       Assert.Equal(New Size(4, 3), shown)
+                       Assert.StartsWith("1 件", count)
                        Assert.False(File.Exists(Path.Combine(d, "b.txt")))
                        Assert.True(File.Exists(Path.Combine(trash, "files", "b.txt")))
+                       Assert.True(File.Exists(c))
                    End Sub)
         Finally
             Environment.SetEnvironmentVariable("XDG_DATA_HOME", Nothing)

@@ -93,7 +93,7 @@ Public Class ImageTests
     End Sub
 
     <Fact>
-    Public Sub SaveAsksBeforeOverwritingAndStopsOnAMissingFolderOrEmptyFrame()
+    Public Sub SaveAsksBeforeOverwritingAndStopsOnAMissingFolderEmptyFrameOrFailedWrite()
         Dim d = NewFolder()
         Picture(d)
         Dim existing = Path.Combine(d, "pic.png")
@@ -121,10 +121,17 @@ Public Class ImageTests
                                                 UI.Answer("OK")
                                                 s.Button保存.PerformClick()
                                                 stillOpen.Add(s.Visible)
+                                                ' a file that cannot be written, here a folder's name, keeps the form open
+                                                Directory.CreateDirectory(Path.Combine(d, "taken.bmp"))
+                                                s.TextBoxファイル名.Text = "taken"
+                                                s.CheckBox縮小指示.Checked = False
+                                                UI.Answer("OK")
+                                                s.Button保存.PerformClick()
+                                                stillOpen.Add(s.Visible)
                                                 s.Buttonキャンセル.PerformClick()
                                             End Sub)
                    f.保存ToolStripMenuItem.PerformClick()
-                   Assert.Equal({True, True, True}, stillOpen)
+                   Assert.Equal({True, True, True, True}, stillOpen)
                    Assert.Equal(before, File.ReadAllBytes(Path.Combine(d, "pic.bmp")))
                End Sub)
     End Sub
