@@ -350,8 +350,8 @@ Partial Public Class Form1
                 ix = ListBoxFiles.Items.IndexOf(" " & 元の名前)
                 If ix >= 0 Then ListBoxFiles.Items(ix) = " " & fileName
 
-                If fileName = 選択ファイル名 Then
-                    ListBoxFiles.SelectedIndex = ListBoxFiles.SelectedIndex
+                If 元の名前 = 選択ファイル名 Then
+                    項目を選択()
                 End If
 
             Case WatcherChangeTypes.Changed
