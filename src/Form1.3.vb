@@ -342,9 +342,10 @@ Partial Public Class Form1
         frmFolder.Location = pNt
         frmFolder.ListBoxFolders.Text = 対象フォルダ
 
-        frmFolder.ShowDialog()
+        ' Only OK moves; Cancel leaves the selection in the list, so its text is not read then.
+        If frmFolder.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        ' The text is read however the dialog closed; an empty or non-existent folder is ignored.
+        ' An empty or non-existent folder is ignored.
         Dim フォルダ As String = frmFolder.ListBoxFolders.Text
 
         If フォルダ <> "" AndAlso Directory.Exists(フォルダ) Then

@@ -19,14 +19,14 @@ Public Class Formフォルダ選択
     End Sub
 
     Private Sub ButtonCancel_Click(sender As Object, e As EventArgs) Handles ButtonCancel.Click
-        ' Cancel clears the selection and empties the list's Text, while OK closes with the
-        ' selection left as it is.
-        ListBoxFolders.SelectedIndex = -1
+        ' Cancel empties the list's Text, while OK closes with the selection left as it is.
         ListBoxFolders.Text = ""
         Me.Close()
     End Sub
 
     Private Sub ButtonOK_Click(sender As Object, e As EventArgs) Handles ButtonOK.Click
+        ' 呼び出し元は OK で閉じた時だけ選んだフォルダへ移る
+        Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
 
