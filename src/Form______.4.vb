@@ -380,8 +380,9 @@ Public Class Form画像回転切取
                 End Using
             Case "拡張"
                 ' Only "保存" can return True.
-                PictureBox0.Image.Dispose()
+                Dim 前の画像 As Image = PictureBox0.Image
                 PictureBox0.Image = img
+                前の画像.Dispose()
         End Select
         Return False
     End Function

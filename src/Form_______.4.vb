@@ -55,8 +55,9 @@ Public Class Form選択ファイル群
                     fs = New System.IO.FileStream(f_path, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                     img = Image.FromStream(fs)
                     ' 複製を表示し、ファイルを閉じても使えるようにする
-                    If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+                    Dim 前の画像 As Image = PictureBox1.Image
                     PictureBox1.Image = New Bitmap(img)
+                    If 前の画像 IsNot Nothing Then 前の画像.Dispose()
                     img.Dispose()
                 Catch ex As Exception
                     MsgBox(ex.Message)
