@@ -776,7 +776,10 @@ Partial Public Class Form1
 
         With PictureBox1
             ' libgdiplus leaves a bitmap that was drawn on unflipped; a clone of it flips.
+            ' The clone replaces the picture, so the one it was made from is disposed.
+            Dim 前の画像 As Image = .Image
             .Image = CType(.Image.Clone(), Image)
+            前の画像.Dispose()
             ' RotateFlip changes the Image object in place, so the saving and cropping forms that
             ' receive this object get the rotated pixels.
             .Image.RotateFlip(回転方式)
