@@ -1,6 +1,55 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents NumericUpDown年 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ListBox日付 As System.Windows.Forms.ListBox
+    Friend WithEvents ComboBox月 As System.Windows.Forms.ComboBox
+    Friend WithEvents DataSet設定 As DateFiles.DataSet1
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents Button上位フォルダ As System.Windows.Forms.Button
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents Button下 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Format文字列BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Format文字列BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents Format文字列BindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents ListBoxFiles As System.Windows.Forms.ListBox
+    Friend WithEvents Button開 As System.Windows.Forms.Button
+    Friend WithEvents TextBox表示 As System.Windows.Forms.TextBox
+    Friend WithEvents WebBrowser表示 As System.Windows.Forms.WebBrowser
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ContextMenuStripM As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Edit実行 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Open実行 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ContextMenuStripPictureBox As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 左回転ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 右回転ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 半回転DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 上下反転CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 左右反転GToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 保存ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 切取保存ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 親フォルダToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBoxIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents 姉フォルダEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 妹フォルダSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Edit実行FToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Open実行ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 登録済フォルダから選択VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents フォルダ登録ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents フォルダダイアログで選択DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 選択ファイルの削除XToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button説明 As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuStrip日付 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 先月SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 翌月FToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 月ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 月ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 月ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 月ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 月ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 月ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 月ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
