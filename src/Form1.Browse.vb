@@ -243,7 +243,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "ホイール回転時の処理"
-    Private Sub ButtonF_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button開.MouseWheel
+    Private Sub Button開_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button開.MouseWheel
 
 
         ホイール回転(e.Delta)
@@ -768,7 +768,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-    Private Sub Button姉_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button姉.Click
+    Private Sub Button姉_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button姉.Click
         フォルダ姉()
 
     End Sub

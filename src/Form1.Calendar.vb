@@ -564,15 +564,15 @@ Partial Public Class Form1
 
 #Region "ContextMenuFileS"
 
-	Private Sub 切り取りXToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ファイル切り取りXToolStripMenuItem.Click
+	Private Sub ファイル切り取りXToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ファイル切り取りXToolStripMenuItem.Click
 		切り取り()
 	End Sub
 
-	Private Sub コピーCToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ファイルコピーCToolStripMenuItem.Click
+	Private Sub ファイルコピーCToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ファイルコピーCToolStripMenuItem.Click
 		コピー()
 	End Sub
 
-	Private Sub 貼り付けVToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ファイル貼り付けVToolStripMenuItem.Click
+	Private Sub ファイル貼り付けVToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ファイル貼り付けVToolStripMenuItem.Click
 		貼り付け()
 	End Sub
 

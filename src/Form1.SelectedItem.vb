@@ -306,7 +306,7 @@ Partial Public Class Form1
         Call フォルダダイアログで選択()
     End Sub
 
-    Private Sub フォルだ記憶WToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles フォルダ記憶WToolStripMenuItem.Click
+    Private Sub フォルダ記憶WToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles フォルダ記憶WToolStripMenuItem.Click
         Call 現在のフォルダを登録()
     End Sub
 
@@ -423,7 +423,7 @@ Partial Public Class Form1
         Call ファイル関連メニュー呼び出し()
     End Sub
 
-    Private Sub Button実行_Click_1(sender As Object, e As EventArgs) Handles Button開.Click
+    Private Sub Button開_Click(sender As Object, e As EventArgs) Handles Button開.Click
         Call 実行()
     End Sub
 

@@ -159,7 +159,7 @@ Public Class Formファイル名一括変更
         Me.Close()
     End Sub
 
-    Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Stop first so one start gives exactly one rebuild.
         Timer1.Stop()
         ReadFolder()

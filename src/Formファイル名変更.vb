@@ -7,7 +7,7 @@ Public Class Formファイル名変更
     Public 実行指令 As Boolean
     Public 新ファイル名 As String
 
-    Private Sub Form年月ファイル名変更_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub Formファイル名変更_Load(sender As Object, e As EventArgs) Handles Me.Load
         マウスカーソル位置指定(Me.Button実行)
         実行指令 = False
         ' The extension keeps its dot, so "a.b.txt" splits into "a.b" and ".txt".
@@ -20,7 +20,7 @@ Public Class Formファイル名変更
     ''' <summary>
     ''' This runs on every close, cancel included, so callers must check 実行指令 before using 新ファイル名.
     ''' </summary>
-    Private Sub Form年月ファイル名変更_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Formファイル名変更_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         新ファイル名 = TextBox新ファイル名we.Text & TextBox拡張子.Text
     End Sub
 

@@ -11,7 +11,7 @@ Public Class Form年月Format
     End Sub
 
 
-    Private Sub Button確定_Click(sender As Object, e As EventArgs) Handles Button書式変更.Click
+    Private Sub Button書式変更_Click(sender As Object, e As EventArgs) Handles Button書式変更.Click
         ' Stores the string built by the last preview, so what is saved always matches what the
         ' sample box shows.
         My.Settings.年月書式 = format
@@ -19,7 +19,7 @@ Public Class Form年月Format
         Me.Close()
     End Sub
 
-    Private Sub Buttonキャンセル_Click(sender As Object, e As EventArgs) Handles Button中止.Click
+    Private Sub Button中止_Click(sender As Object, e As EventArgs) Handles Button中止.Click
         Me.Close()
     End Sub
 
@@ -53,18 +53,18 @@ Public Class Form年月Format
         サンプル表示()
     End Sub
 
-    Private Sub ComboBox_Format_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox年.SelectedIndexChanged
+    Private Sub ComboBox年_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox年.SelectedIndexChanged
         サンプル表示()
     End Sub
 
-    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox前付加.TextChanged
+    Private Sub TextBox前付加_TextChanged(sender As Object, e As EventArgs) Handles TextBox前付加.TextChanged
         サンプル表示()
     End Sub
-    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox後付加.TextChanged
+    Private Sub TextBox後付加_TextChanged(sender As Object, e As EventArgs) Handles TextBox後付加.TextChanged
         サンプル表示()
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox連結.SelectedIndexChanged
+    Private Sub ComboBox連結_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox連結.SelectedIndexChanged
         サンプル表示()
     End Sub
 

@@ -12,7 +12,7 @@ Public Class Form日付ファイル名変更
     '-------------------------------------------------------------------------------
     ' フォームロード処理
     '
-    Private Sub Formファイル名変更_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form日付ファイル名変更_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Starts as cancelled so that closing the window any other way than the rename button is
         ' treated as a cancel; only Buttonファイル名変更 clears it.
         Me.中止フラグ = True
@@ -35,14 +35,14 @@ Public Class Form日付ファイル名変更
     ''' <summary>
     ''' First build of the new name, once all controls are visible.
     ''' </summary>
-    Private Sub Formファイル名変更_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub Form日付ファイル名変更_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         Call disp新ファイル名()
     End Sub
 
     '-------------------------------------------------------------------------------
     ' フォームclose処理
     '
-    Private Sub Formファイル名変更_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Form日付ファイル名変更_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         'ComboBox_formatのプロパティへ保存
         My.Settings.fnFormat = Me.ComboBox_Format.Text
     End Sub
@@ -80,7 +80,7 @@ Public Class Form日付ファイル名変更
     Private Sub TextBox前付加_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox前付加.TextChanged
         Call disp新ファイル名()
     End Sub
-    Private Sub TextBox後付加2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox後付加.TextChanged
+    Private Sub TextBox後付加_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox後付加.TextChanged
         Call disp新ファイル名()
     End Sub
     Private Sub ComboBox_Format_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Format.TextChanged

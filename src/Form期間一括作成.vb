@@ -28,7 +28,7 @@ Public Class Form期間一括作成
         Me.Close()
     End Sub
 
-    Private Sub DateTimePicker開始期間_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker開始日.ValueChanged
+    Private Sub DateTimePicker開始日_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker開始日.ValueChanged
         ファイル名設定()
     End Sub
 

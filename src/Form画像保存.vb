@@ -247,7 +247,7 @@ Public Class Form画像保存
         End If
     End Sub
 
-    Private Sub TextBox縮小枠_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox縮小枠.Validating
+    Private Sub ComboBox縮小枠_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox縮小枠.Validating
         ' Non-numeric text is replaced with 1200 and e.Cancel keeps focus in the box.
         If Not IsNumeric(ComboBox縮小枠.Text) Then
             ComboBox縮小枠.Text = 1200

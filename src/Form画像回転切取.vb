@@ -91,7 +91,7 @@ Public Class Form画像回転切取
         End With
     End Sub
 
-    Private Sub PictureBox1_MouseClick(sender As Object, e As MouseEventArgs) Handles PictureBox0.MouseClick
+    Private Sub PictureBox0_MouseClick(sender As Object, e As MouseEventArgs) Handles PictureBox0.MouseClick
 
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
@@ -152,7 +152,7 @@ Public Class Form画像回転切取
         マウスカーソル位置指定(PictureBox0, p)
     End Sub
 
-    Private Sub PictureBox1_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox0.MouseMove
+    Private Sub PictureBox0_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox0.MouseMove
         四角描画消去()
         今回位置 = e.Location - 表現枠.Location
 
@@ -502,7 +502,7 @@ Public Class Form画像回転切取
         マウス位置設定(2)
     End Sub
 
-    Private Sub Form1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Form画像回転切取_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' KeyPreview lets the form see these keys first. They match the access keys in the menu
         ' text, not the item names. Unlike the fourth click, S leaves the form open whatever the
         ' save returns.
