@@ -10,9 +10,7 @@ Public Class Class祝日
     Private 設定年 As Integer = 0
 
     Private Function getPath() As String
-        ''' <summary>
-        ''' 祝日データファイル 名
-        ''' </summary>
+        ' 祝日データファイル 名
         Return IO.Path.Combine( _
             My.Application.Info.DirectoryPath, "Holidays.xml")
     End Function
@@ -22,10 +20,10 @@ Public Class Class祝日
             '------- テーブルを初期化
             Tbl.Clear()
             '------- XMLファイルを読み込む
-            Using writer As New IO.StreamReader( _
+            Using reader As New IO.StreamReader( _
                 getPath, System.Text.Encoding.Default)
-                Ds.ReadXml(writer)
-                writer.Close()
+                Ds.ReadXml(reader)
+                reader.Close()
             End Using
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -173,13 +171,11 @@ Public Class Class祝日
     End Sub
     Private Function 春分の日(ByVal y As Integer) As Integer
         ' Y=0.24242*x-Int(x/4)+35.84
-        Dim 年 = Int(0.24242 * y - Int(y / 4) + 35.84)
-        Return 年
+        Return Int(0.24242 * y - Int(y / 4) + 35.84)
     End Function
     Private Function 秋分の日(ByVal y As Integer) As Integer
         ' For 2024: 489.889 - 506 + 39.01 = 22.899, so September 22.
-        Dim 年 = Int(0.24204 * y - Int(y / 4) + 39.01)
-        Return 年
+        Return Int(0.24204 * y - Int(y / 4) + 39.01)
     End Function
 
     Private Function 第2月曜日(ByVal y As Integer, ByVal m As Integer, ByVal d As Integer) As Integer

@@ -656,7 +656,7 @@ Partial Public Class Form1
         Dim ft As String
         '文字列を取得する
         ft = ListBoxFiles.Items(ix)
-        Dim e_index As Integer
+        Dim e_text_x As Integer
         Dim e_x As Integer
         Dim e_y As Integer
         Dim e_w As Integer
@@ -666,8 +666,7 @@ Partial Public Class Form1
         Dim brs As Brush
         Dim fclr As Color
 
-        ' e_index holds the x position where the text starts, not an item index.
-        e_index = e.Bounds.X
+        e_text_x = e.Bounds.X
         fclr = Color.Black
 
         clr = Color.FromArgb(255, 255, 255, 255)
@@ -747,20 +746,18 @@ Partial Public Class Form1
         End If
 
         If img >= 0 Then
-            Dim aaa As Image
-            aaa = Me.ImageList1.Images(img)
-            e.Graphics.DrawImage(aaa, New Rectangle(e_x, e_y, 16, 16))
+            e.Graphics.DrawImage(Me.ImageList1.Images(img), New Rectangle(e_x, e_y, 16, 16))
 
             ' Text starts after the 16-pixel icon, or 4 pixels in when there is none.
-            e_index += 16
+            e_text_x += 16
 
         Else
-            e_index += 4
+            e_text_x += 4
 
         End If
 
         brs = New SolidBrush(fclr)
-        e.Graphics.DrawString(ft, e.Font, brs, New RectangleF(e_index, e_y + 1, e_w, e_h))
+        e.Graphics.DrawString(ft, e.Font, brs, New RectangleF(e_text_x, e_y + 1, e_w, e_h))
         brs.Dispose()
 
         e.Graphics.DrawLine(Pens.SkyBlue, e_x, (e_y + e_h - 1), e_x + e_w - 2, (e_y + e_h - 1))

@@ -110,7 +110,7 @@ Partial Public Class Form1
             ' The width and height come from the last image shown, and non-images reset them to 0,
             ' so only images get dimensions. For example, 1920×1080 shows "(1.778/0.563)".
             If 画像高 > 0 Then
-                画像寸法 = "　" & CStr(画像幅) & "×" & CStr(画像高) & "(" & (CDbl(画像幅) / CDbl(画像高)).ToString("F3") & "/" & (CDbl(画像高) / CDbl(画像幅)).ToString("F3") & ")"
+                画像寸法 = "　" & 画像幅 & "×" & 画像高 & "(" & (画像幅 / 画像高).ToString("F3") & "/" & (画像高 / 画像幅).ToString("F3") & ")"
             End If
 
             Me.Text = 選択ファイルパス & "　 " & サイズ & 画像寸法
@@ -138,7 +138,6 @@ Partial Public Class Form1
 
         ファイルサイズ = getFileSize(filePath)
 
-        Dim エラー As String = ""
         Dim ftype As String = Path.GetExtension(filePath).ToLower
         ' Images set 画像幅 and 画像高 themselves; everything else resets them below.
         If 画像拡張子です(ftype) Then
@@ -508,14 +507,14 @@ Partial Public Class Form1
 
         Try
             'ProcessStartInfoオブジェクトを作成する
-            Dim udpProcStartInfo As New System.Diagnostics.ProcessStartInfo()
+            Dim procStartInfo As New System.Diagnostics.ProcessStartInfo()
             ' With a verb set, the path is started through the shell, so "open" and "edit" run the
             ' file's registered action.
-            udpProcStartInfo.FileName = fpath
+            procStartInfo.FileName = fpath
 
             '起動する
-            udpProcStartInfo.Verb = 動詞
-            System.Diagnostics.Process.Start(udpProcStartInfo)
+            procStartInfo.Verb = 動詞
+            System.Diagnostics.Process.Start(procStartInfo)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -627,8 +626,8 @@ Partial Public Class Form1
         ' move (cut), 1 means copy, and 5 means copy plus link, which is what a copy here sets.
         moveStream.Read(moveBytes, 0, moveBytes.Length)
         Select Case moveBytes(0)
-            Case 2 : dropEffect = "MOVE"
-            Case 1, 5 : dropEffect = "COPY"
+            Case DragDropEffects.Move : dropEffect = "MOVE"
+            Case DragDropEffects.Copy, DragDropEffects.Copy Or DragDropEffects.Link : dropEffect = "COPY"
             Case Else : dropEffect = ""
         End Select
 
@@ -643,7 +642,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub クリップ実行(ByVal 趣旨 As String)
-        Dim msg As String = ""
         SetFileクリップ(趣旨, 選択ファイルパス)
 
     End Sub
@@ -668,11 +666,9 @@ Partial Public Class Form1
                     .処理対象ファイルパス = 選択ファイルパス
                     .TextBoxファイル名.Text = 選択ファイル名
                     .ShowDialog()
-                    Dim 処理結果 = .処理結果
-
                     ' The list item is removed only when the form reports a move, because a copy
                     ' leaves the file in this folder.
-                    If 処理結果 = "移動" Then
+                    If .処理結果 = "移動" Then
                         Call RemoveItem(選択ファイル名)
                     End If
                 End With

@@ -24,9 +24,8 @@ Public Class Formファイル名一括変更
         Dim DT As DataTable = DataSetWork.Tables("DataTableRename")
         DT.Clear()
 
-        Dim fileEntries As String = フォルダ
         ' Numbers follow the order GetFiles returns, which is not sorted here.
-        Dim files() As String = Directory.GetFiles(fileEntries)
+        Dim files() As String = Directory.GetFiles(フォルダ)
         Dim sr As New Class文字列置換
         Dim sno As Integer = CInt(NumericUpDown連番初期値.Value)
 
@@ -43,10 +42,9 @@ Public Class Formファイル名一括変更
                 .対象フォルダ = フォルダ
                 .ファイルサイズ = getFileSize(fileName)
                 .指定日付 = Form1.指定日付
-                Dim nf As String = ComboBox_Format.Text
                 ' The original extension is appended before ファイル名検査修正, so that call sees the full
                 ' name.
-                Dim newFilesName As String = .文字列置換(nf) + Path.GetExtension(fileName)
+                Dim newFilesName As String = .文字列置換(ComboBox_Format.Text) + Path.GetExtension(fileName)
                 newFilesName = ファイル名検査修正(newFilesName)
                 Dim rr As DataRow = DT.NewRow
                 rr("n") = sno

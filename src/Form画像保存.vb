@@ -18,7 +18,7 @@ Public Class Form画像保存
         Dim str As String
 
         Me.Size = My.Settings.gsSize
-        str = IO.Path.GetExtension(ComboBoxフォルダ.Text.ToString)
+        str = IO.Path.GetExtension(ComboBoxフォルダ.Text)
         ComboBox出力画像種別.SelectedItem = Mid(str, 2).ToLower
         ComboBox縮小枠型.SelectedItem = My.Settings.gs縮小枠型
         ComboBox補完方法.SelectedItem = My.Settings.gs補完方法
@@ -160,7 +160,6 @@ Public Class Form画像保存
         Dim tn As Image = img.GetThumbnailImage( _
                             幅 * 縮小率計算(幅, 高, 120), 高 * 縮小率計算(幅, 高, 120), Nothing, IntPtr.Zero)
         Dim image_file As Bitmap
-        Dim simg As Bitmap = img
         Dim To幅 As Integer
         Dim To高 As Integer
         Dim 縮小率 As Double
@@ -182,7 +181,7 @@ Public Class Form画像保存
             Dim g As Graphics = Graphics.FromImage(image_file)
 
             g.InterpolationMode = get補完種別()
-            g.DrawImage(simg, 0, 0, To幅, To高)
+            g.DrawImage(img, 0, 0, To幅, To高)
             g.Dispose()
         Else
             image_file = Nothing
@@ -194,7 +193,7 @@ Public Class Form画像保存
                 Dim encPrms As New EncoderParameters(1)
                 ' 品質設定
                 Dim encPrm As New EncoderParameter( _
-                                        System.Drawing.Imaging.Encoder.Quality, CType(jpg品質, Long))
+                                        System.Drawing.Imaging.Encoder.Quality, jpg品質)
                 ' 品質設定
                 encPrms.Param(0) = encPrm
                 For Each codeinfo As ImageCodecInfo In System.Drawing.Imaging.ImageCodecInfo.GetImageEncoders()
@@ -202,7 +201,7 @@ Public Class Form画像保存
                         ' With ratio 1 no new bitmap exists and image_file is Nothing, so the
                         ' displayed image itself is written.
                         If 縮小率 = 1 Then
-                            simg.Save(MakeFilePath, codeinfo, encPrms)
+                            img.Save(MakeFilePath, codeinfo, encPrms)
                         Else
                             image_file.Save(MakeFilePath, codeinfo, encPrms)
                         End If
@@ -224,7 +223,7 @@ Public Class Form画像保存
             End Select
             If Not IsNothing(ifmt) Then
                 If 縮小率 = 1 Then
-                    simg.Save(MakeFilePath, ifmt)
+                    img.Save(MakeFilePath, ifmt)
                 Else
                     image_file.Save(MakeFilePath, ifmt)
                 End If

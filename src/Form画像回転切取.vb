@@ -147,9 +147,7 @@ Public Class Form画像回転切取
 
 
     Private Sub マウス位置設定(ByVal 四角ix)
-        Dim p As Point
-        p = 表現枠.Location + 四角位置(四角ix)
-        マウスカーソル位置指定(PictureBox0, p)
+        マウスカーソル位置指定(PictureBox0, 表現枠.Location + 四角位置(四角ix))
     End Sub
 
     Private Sub PictureBox0_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox0.MouseMove
@@ -437,9 +435,7 @@ Public Class Form画像回転切取
     End Sub
 
     Private Function multiPoint(ByVal po As Point, ByVal k As Double) As Point
-        Dim tmp As Point
-        tmp = New Point(po.X * k, po.Y * k)
-        Return tmp
+        Return New Point(po.X * k, po.Y * k)
     End Function
 
     Dim メニュー中 As Boolean = False

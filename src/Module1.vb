@@ -41,7 +41,7 @@ Module Module1
         Dim files() As String = CType(e.Data.GetData("FileDrop", False), String())
 
         If files.Length > 0 Then
-            Return (files(0))
+            Return files(0)
         End If
         Return ""
     End Function
@@ -77,7 +77,7 @@ Module Module1
         Dim objWS As New WshShellClass
         Dim WshUrlLink As WshShortcut
         WshUrlLink = objWS.CreateShortcut(path)
-        Return (WshUrlLink.TargetPath)
+        Return WshUrlLink.TargetPath
     End Function
 
     Public Function Nzb(ByVal b) As Boolean
@@ -251,13 +251,13 @@ Module Module1
         Dim dropEffect As Byte() = New Byte(3) {}
         Select Case 趣旨
             Case "MOVE"
-                dropEffect(0) = CType(2, Byte)
+                dropEffect(0) = DragDropEffects.Move
             Case "COPY"
-                dropEffect(0) = CType(5, Byte)
+                dropEffect(0) = DragDropEffects.Copy Or DragDropEffects.Link
         End Select
-        dropEffect(1) = CType(0, Byte)
-        dropEffect(2) = CType(0, Byte)
-        dropEffect(3) = CType(0, Byte)
+        dropEffect(1) = 0
+        dropEffect(2) = 0
+        dropEffect(3) = 0
         Dim dropStream As System.IO.Stream = New System.IO.MemoryStream(4)
         dropStream.Write(dropEffect, 0, dropEffect.Length)
         ' Mono's clipboard hands this same stream to the paste, which reads it from here
